@@ -1,0 +1,62 @@
+Partial Class frm_WelletraTool
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lb_company_Name As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_BaudRate As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Com_Port As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_ComConnection As System.Windows.Forms.Label
+    Friend WithEvents lbl_BaudRate As System.Windows.Forms.Label
+    Friend WithEvents cbt_Serial_Disconnect As System.Windows.Forms.Button
+    Friend WithEvents cbt_Serial_Connect As System.Windows.Forms.Button
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents pg_CylinderSettings As System.Windows.Forms.TabPage
+    Friend WithEvents lbl_special_password As System.Windows.Forms.Label
+    Friend WithEvents tb_s_p As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Bremsenwiderstand_Chopper As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Bremsenwiderstand_Leistung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Bremsenwiderstand_Wert As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Geber_Motor_Untersetzung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Geber_Motor_Uebersetzung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_max_Pos_Offset As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_min_Pos_Offset As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Rotation_A_B As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_G_Untersetzung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_G_Uebersetzung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_SpeicherMode As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Motor_Parameteridentifikation As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_Stator_Widerstand As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_Motorschaltung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_cos_phi As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_Nennleistung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_Nennspannung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_Nennstrom As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_Nenndrehzahl As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_M_Nennfrequenz As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_Drehmoment As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_max_Frequenz As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_min_Frequenz As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_max_Pos As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_ParA_min_Pos As System.Windows.Forms.TextBox
+    Friend WithEvents nud_ParA_Bremsenwiderstand_Chopper As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_ParA_Bremsen_Widerstand_Chopper As System.Windows.Forms.Label
+    Friend WithEvents nud_ParA_Bremsenwiderstand_Leistung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_ParA_Bremsen_Widerstand_Leistung As System.Windows.Forms.Label
+    Friend WithEvents nud_ParA_Bremsenwiderstand_Wert As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_ParA_Bremsen_Widerstand_Wert As System.Windows.Forms.Label
+    Friend WithEvents nud_ParA_Geber_Motor_Untersetzung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_ParA_Geber_Motor_Uebersetzung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_off_abs_max_pos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_ParA_max_Pos_Offeset As System.Windows.Forms.Label
+    Friend WithEvents nud_off_abs_min_pos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_ParA_min_Pos_offset As System.Windows.Forms.Label
+    Friend WithEvents cbo_ParA_Rotation_A_B As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_ParA_Rotation_A_B As System.Windows.Forms.Label
+    Friend WithEvents nud_ParA_G_Untersetzung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_ParA_G_Uebersetzung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_ParA_G_Untersetzung As System.Windows.Forms.Label
+    Friend WithEvents lbl_ParA_G_Uebersetzung As System.Windows.Forms.Label
+    Friend WithEvents gb_AdditionalFunctions As System.Windows.Forms.GroupBox
+
+End Class
