@@ -157,34 +157,43 @@ Partial Public Class frm_WelletraTool
             ' The refresh timer is stopped before the jog stop and the port close.
             tim_RefreshValues.Enabled = False
             StopToJog()
-            sp_ComConnection.Close()
-            cbt_Serial_Connect.Enabled = True
-            cbt_Serial_Disconnect.Enabled = False
-            pb_Connected.Visible = False
-            pb_Disconnected.Visible = True
-            cbt_CustSett_Send.Enabled = False
-            cbt_CustSett_Cancel.Enabled = False
-            cbt_CustAdvSett_Send.Enabled = False
-            cbt_CustAdvSett_Send_Special_Parameter_DW.Enabled = False
-            cbt_CustAdvSett_Send_Special_Parameter_W.Enabled = False
-            cbt_CustAdvSett_Cancel.Enabled = False
-            cbt_WelletraSett_Send.Enabled = False
-            cbt_WelletraSett_Cancel.Enabled = False
-            cbt_Werkseinstellung_programmieren.Enabled = False
-            cbt_Reset_Encoder.Enabled = False
-            bt_jog.Enabled = False
-            btnJogLeft.Enabled = False
-            btnJogLeft_slow.Enabled = False
-            btnJogRight.Enabled = False
-            btnJogRight_slow.Enabled = False
-            tb_Jog_Position.Enabled = False
-            tb_speed_slow.Enabled = False
-            tb_speed_fast.Enabled = False
-            pb_Data_Transfer_left_hand.Visible = False
-            pb_Data_Transfer_right_hand.Visible = False
-            All_values_read = 0
+            com_port_close()
         End If
 dc:
+    End Sub
+
+    ''' <summary>
+    ''' Closes the port and puts the window back into the disconnected state, without the jog
+    ''' stop writes. The write methods call it after a timeout.
+    ''' </summary>
+    Private Sub com_port_close()
+        tim_RefreshValues.Enabled = False
+        sp_ComConnection.Close()
+        cbt_Serial_Connect.Enabled = True
+        cbt_Serial_Disconnect.Enabled = False
+        pb_Connected.Visible = False
+        pb_Disconnected.Visible = True
+        cbt_CustSett_Send.Enabled = False
+        cbt_CustSett_Cancel.Enabled = False
+        cbt_CustAdvSett_Send.Enabled = False
+        cbt_CustAdvSett_Send_Special_Parameter_DW.Enabled = False
+        cbt_CustAdvSett_Send_Special_Parameter_W.Enabled = False
+        cbt_CustAdvSett_Cancel.Enabled = False
+        cbt_WelletraSett_Send.Enabled = False
+        cbt_WelletraSett_Cancel.Enabled = False
+        cbt_Werkseinstellung_programmieren.Enabled = False
+        cbt_Reset_Encoder.Enabled = False
+        bt_jog.Enabled = False
+        btnJogLeft.Enabled = False
+        btnJogLeft_slow.Enabled = False
+        btnJogRight.Enabled = False
+        btnJogRight_slow.Enabled = False
+        tb_Jog_Position.Enabled = False
+        tb_speed_slow.Enabled = False
+        tb_speed_fast.Enabled = False
+        pb_Data_Transfer_left_hand.Visible = False
+        pb_Data_Transfer_right_hand.Visible = False
+        All_values_read = 0
     End Sub
 
     ''' <summary>
@@ -417,7 +426,7 @@ dc:
             SetPointByte_2 = SetPoint1.HighByte
             TelegramCheckByte = ADR_Byte_1 Xor ADR_Byte_2 Xor ADR_Byte_3 Xor ADR_Byte_4 Xor Sub_ADR_Byte_1 Xor Sub_ADR_Byte_2 Xor Parameter_Byte_1 Xor Parameter_Byte_2 Xor Parameter_Byte_3 Xor Parameter_Byte_4 Xor Parameter_Byte_5 Xor ControlByte Xor StateByte Xor SetPointByte_1 Xor SetPointByte_2
 
-            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(15) = CheckReadSerial)
+            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(15) = CheckReadSerial) And sp_ComConnection.IsOpen
 
                 For i As Integer = 0 To 10 Step +1
                     ByteAnzahl = ByteAnzahl + 1 + 25
@@ -561,7 +570,7 @@ dc:
 
             ' This uses the same echo and check-byte test as the 4-byte methods, but on the
             ' 14-byte layout.
-            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(13) = CheckReadSerial)
+            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(13) = CheckReadSerial) And sp_ComConnection.IsOpen
 
                 For i As Integer = 0 To 10 Step +1
                     ByteAnzahl = ByteAnzahl + 1 + 25

@@ -1,0 +1,30 @@
+Namespace My.Resources
+
+    ''' <summary>
+    ''' The project's own resources (My Project\Resources.resx).
+    ''' </summary>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("TordaRio.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The picture of the switch-on lock lamp (a blank placeholder).
+        ''' </summary>
+        Friend ReadOnly Property rot() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("rot"), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+    End Module
+
+End Namespace
