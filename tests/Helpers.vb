@@ -118,6 +118,7 @@ Public Class Tool
     End Sub
 
     Public Sub Click(ByVal Name As String)
+        Assert.IsTrue(Me(Name).Enabled, Name & " is disabled")
         Raise(Me(Name), "OnClick", EventArgs.Empty)
     End Sub
 
@@ -134,6 +135,12 @@ Public Class Tool
         Me(Name).Text = Text
         Raise(Me(Name), "OnLeave", EventArgs.Empty)
         Raise(Me(Name), "OnValidated", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Selects a page of tab_Main, as a user clicks its tab.</summary>
+    Public Sub Show(ByVal Page As String)
+        CType(Me("tab_Main"), TabControl).SelectedTab = CType(Me(Page), TabPage)
+        Application.DoEvents()
     End Sub
 
     Public Function Box(ByVal Name As String) As CheckBox
