@@ -76,6 +76,9 @@ Public Class Tool
 
     Public ReadOnly Form As New frm_WelletraTool()
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The file a Save or Open dialog is answered with.</summary>
+    Public FileName As String
+    Private Answered As Form
     Private WithEvents Closer As New Timer() With {.Interval = 50}
 
     Public Sub New()
@@ -89,6 +92,12 @@ Public Class Tool
             If Box.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
                 Box.Close()
+            ElseIf Box.GetType().Name = "DialogForm" AndAlso Box IsNot Answered Then
+                Answered = Box
+                Box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                ' Clicked after this tick, so that the boxes the click brings up are closed too.
+                Dim Ok As Button = Box.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open")
+                Box.BeginInvoke(New Action(AddressOf Ok.PerformClick))
             End If
         Next
     End Sub
