@@ -1,20 +1,13 @@
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class DriveTests
 
-    Private Shared Function Connected(ByVal d As Drive) As Tool
-        Dim t As New Tool()
-        t.Connect()
-        t.FirstTick()
-        Return t
-    End Function
-
     Private Shared Function List(ByVal t As Tool, ByVal Name As String) As ComboBox
         Return CType(t(Name), ComboBox)
     End Function
 
     <Test>
     Public Sub J11_BusParameters_ReadEditSendCancel()
-        Using d As New Drive("613.54 1000", "748.0 8", "546.0 1", "546.4 21", "180.0 5", "509.0 3", "613.52 3"), t As Tool = Connected(d)
+        Using d As New Drive("613.54 1000", "748.0 8", "546.0 1", "546.4 21", "180.0 5", "509.0 3", "613.52 3"), t As Tool = Tool.Connected()
             t.Enter("tb_password", "1010")
             t.Show("pg_BusParameter")
             Tool.WaitFor(Function() List(t, "cb_IW_Bus_Setpoint2").SelectedIndex = 21)
@@ -40,7 +33,7 @@ Public Class DriveTests
             Assert.IsTrue(t("tb_bus_Control_Word").Visible)
             Assert.IsEmpty(t.Messages)
         End Using
-        Using d As New Drive("613.54 1000"), t As Tool = Connected(d)
+        Using d As New Drive("613.54 1000"), t As Tool = Tool.Connected()
             t.Enter("tb_password", "1010")
             t.Show("pg_BusParameter")
             Tool.WaitFor(Function() t.Messages.Count > 0)
@@ -51,7 +44,7 @@ Public Class DriveTests
 
     <Test>
     Public Sub J12_ErrorHistory_FromParameters700To706()
-        Using d As New Drive("700.0 1470", "700.1 31", "700.2 20", "701.0 50", "701.4 11", "702.0 455", "703.0 21", "704.0 560", "705.0 24", "706.0 1234"), t As Tool = Connected(d)
+        Using d As New Drive("700.0 1470", "700.1 31", "700.2 20", "701.0 50", "701.4 11", "702.0 455", "703.0 21", "704.0 560", "705.0 24", "706.0 1234"), t As Tool = Tool.Connected()
             t.Show("pg_Errors")
             Tool.WaitFor(Function() t("txt_IW_Stoerung_Letzte_5").Text = "1.1")
             Assert.AreEqual("147", t("txt_IW_Stoerung_aktuell").Text)
@@ -68,7 +61,7 @@ Public Class DriveTests
 
     <Test>
     Public Sub J13_Diagnostics_HelpPage()
-        Using d As New Drive("613.29 7000", "613.62 1000"), t As Tool = Connected(d)
+        Using d As New Drive("613.29 7000", "613.62 1000"), t As Tool = Tool.Connected()
             t.Show("pg_Help")
             Tool.WaitFor(Function() t("tb_Drehung_1_10P_Hub").Text = "7")
             Assert.AreEqual("400", t("txt_Input_Voltage").Text)
@@ -81,7 +74,7 @@ Public Class DriveTests
 
     <Test>
     Public Sub J19_J25_Jog_PressSendsSequenceAndBits_ReleaseRestores()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             d.Clear()
             t.Press("btnJogLeft")
             Assert.AreEqual({"56", "59"}, d.Writes("480.10"))
@@ -96,7 +89,7 @@ Public Class DriveTests
             Assert.AreEqual("500", t("Label17").Text)
             Assert.IsTrue(d.Lines().Last().Contains("cw 047E"))
         End Using
-        Using d As New Drive("741.0 4"), t As Tool = Connected(d)
+        Using d As New Drive("741.0 4"), t As Tool = Tool.Connected()
             t.Press("btnJogRight_slow")
             Assert.AreEqual("Please remove the enable drive signal !", t.Messages.Single())
             Assert.IsEmpty(d.Writes("480.10").Where(Function(v) v = "56"))
@@ -105,7 +98,7 @@ Public Class DriveTests
 
     <Test>
     Public Sub J20_JogToPresetPosition()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Enter("tb_Jog_Position", "50")
             d.Clear()
             t.Press("bt_jog")
@@ -117,7 +110,7 @@ Public Class DriveTests
 
     <Test>
     Public Sub J21_EntryLimits_ClampToReadMinAndMax()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Enter("tb_speed_fast", "80")
             Assert.AreEqual("50", t("tb_speed_fast").Text)
             t.Enter("tb_speed_slow", "1")
@@ -129,7 +122,7 @@ Public Class DriveTests
 
     <Test>
     Public Sub J22_OutOfRange_BiggerRangeWidensAndRestores()
-        Using d As New Drive("700.0 147"), t As Tool = Connected(d)
+        Using d As New Drive("700.0 147"), t As Tool = Tool.Connected()
             Tool.WaitFor(Function() t("Label70").Text = "Position Out Of Range (Extended)")
             Assert.IsTrue(t("Label70").Visible)
             Assert.IsTrue(t("CB_Bigger_Range").Visible)

@@ -168,6 +168,14 @@ Public Class Tool
         Click("cbt_Serial_Connect")
     End Sub
 
+    ''' <summary>A window connected to the running stand-in, after its first refresh tick.</summary>
+    Public Shared Function Connected() As Tool
+        Dim t As New Tool()
+        t.Connect()
+        t.FirstTick()
+        Return t
+    End Function
+
     ''' <summary>Lets the refresh timer run until its first tick has read every page.</summary>
     Public Sub FirstTick()
         WaitFor(Function() Form.All_values_read = 1 AndAlso CType(Me("tim_RefreshValues"), Timer).Enabled)

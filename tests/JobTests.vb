@@ -39,9 +39,7 @@ Public Class JobTests
 
     <Test>
     Public Sub J3_Disconnect_StopsRefreshAndClosesPort()
-        Using d As New Drive(), t As New Tool()
-            t.Connect()
-            t.FirstTick()
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Click("cbt_Serial_Disconnect")
             Assert.IsFalse(CType(t("sp_ComConnection"), IO.Ports.SerialPort).IsOpen)
             Assert.IsFalse(CType(t("tim_RefreshValues"), Timer).Enabled)
@@ -54,23 +52,22 @@ Public Class JobTests
 
     <Test>
     Public Sub J4_FirstTick_FillsPagesFromTheDrive()
-        Using d As New Drive("708.0 5", "601.0 123456"), t As New Tool()
-            t.Connect()
-            t.FirstTick()
+        Using d As New Drive("708.0 5", "601.0 123456"), t As Tool = Tool.Connected()
             Assert.AreEqual("123.456", t("txt_IW_Position").Text)
             Assert.AreEqual("SK205E (Online)", t("tb_Type_of_FC").Text)
             Assert.AreEqual("1", t("txt_IW_Digitale_Eingaenge_DIN1").Text)
             Assert.AreEqual("0", t("txt_IW_Digitale_Eingaenge_DIN2").Text)
             Assert.AreEqual("1", t("txt_IW_Digitale_Eingaenge_DIN3").Text)
             Assert.AreEqual("10", t("txt_IW_PME_Pos_Eingefahren").Text)
+            Dim Bar As Control = CType(t("pb_CylinderMove"), Control), Base As Control = CType(t("pb_Cylinder"), Control)
+            Assert.AreEqual(Base.Top - 325 * 123.456 / 200, Bar.Top, 1)
+            Assert.AreEqual(Base.Top, Bar.Bottom)
         End Using
     End Sub
 
     <Test>
     Public Sub J5_WriteWithoutAnswer_TimesOutAndDisconnects()
-        Using d As New Drive(), t As New Tool()
-            t.Connect()
-            t.FirstTick()
+        Using d As New Drive(), t As Tool = Tool.Connected()
             CType(t("tim_RefreshValues"), Timer).Enabled = False
             d.Silence()
             t.Click("cbt_Werkseinstellung_programmieren")
@@ -83,9 +80,7 @@ Public Class JobTests
 
     <Test>
     Public Sub J16_Options_SentTo613_54_AndReadBackAtConnect()
-        Using d As New Drive(), t As New Tool()
-            t.Connect()
-            t.FirstTick()
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Enter("tb_password", "130868")
             t.Box("cb_8_prog_positions").Checked = True
             t.Box("cb_option_speed").Checked = True
@@ -93,9 +88,7 @@ Public Class JobTests
             t.Click("cbt_WelletraSett_Send")
             Assert.AreEqual({"644000"}, d.Writes("613.54"))
         End Using
-        Using d As New Drive("613.54 1033000"), t As New Tool()
-            t.Connect()
-            t.FirstTick()
+        Using d As New Drive("613.54 1033000"), t As Tool = Tool.Connected()
             Assert.IsTrue(t.Box("cb_Bus_Controlled").Checked)
             Assert.IsTrue(t.Box("cb_analog_setpoint").Checked)
             Assert.IsTrue(t.Box("cb_option_trust").Checked)
@@ -109,9 +102,7 @@ Public Class JobTests
 
     <Test>
     Public Sub J16_Modes_ExcludeEachOther_AndWrite610()
-        Using d As New Drive(), t As New Tool()
-            t.Connect()
-            t.FirstTick()
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Box("cb_2_prog_positions").Checked = True
             d.Clear()
             t.Box("cb_analog_setpoint").Checked = True

@@ -3,13 +3,6 @@ Imports System.Drawing
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class SettingsTests
 
-    Private Shared Function Connected(ByVal d As Drive) As Tool
-        Dim t As New Tool()
-        t.Connect()
-        t.FirstTick()
-        Return t
-    End Function
-
     Private Shared Function Nud(ByVal t As Tool, ByVal Name As String) As NumericUpDown
         Return CType(t(Name), NumericUpDown)
     End Function
@@ -20,7 +13,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J6_Password_LevelsPagesAndReset()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Show("pg_CustomerAdvancedSettings")
             StringAssert.StartsWith("Unable to load this tab.", t.Messages.Single())
             Assert.AreEqual(0, CType(t("tab_Main"), TabControl).SelectedIndex)
@@ -44,7 +37,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J7_CustomerSettings_EditSendCancel()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Show("pg_CustomerSettings")
             Dim Retracted As NumericUpDown = Nud(t, "nud_PME_Pos_Eingefahren")
             Retracted.Value = 12
@@ -71,7 +64,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J8_AnalogScaling_WritesOrRefuses()
-        Using d As New Drive("613.54 8000"), t As Tool = Connected(d)
+        Using d As New Drive("613.54 8000"), t As Tool = Tool.Connected()
             t.Show("pg_CustomerSettings")
             t.Click("cbt_CustSett_Cancel")
             Nud(t, "nud_PME_Pos_Ausgefahren").Value = 90
@@ -89,7 +82,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J9_AdvancedSettings_SendWritesChanged_CancelRestores()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Enter("tb_password", "1010")
             t.Show("pg_CustomerAdvancedSettings")
             Tool.WaitFor(Function() t("txt_IW_PME_Pfaktor").Text = "5")
@@ -107,7 +100,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J10_SpecialParameter_ReadLiveAndWritten()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Enter("tb_password", DailyCode())
             t.Show("pg_CustomerAdvancedSettings")
             Nud(t, "nud_PME_Parameter_Adresse").Value = 105
@@ -129,7 +122,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J14_ActuatorSettings_SendWritesChangedThenOption_CancelRestores()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Enter("tb_password", "130868")
             t.Show("pg_CylinderSettings")
             Dim Rated As NumericUpDown = Nud(t, "nud_ParA_M_Nennstrom")
@@ -154,7 +147,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J15_ConverterType_BoxesExclude_AndType5Writes424()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             d.Clear()
             t.Box("cb_FC_535E").Checked = True
             Assert.IsFalse(t.Box("cb_FC_205E").Checked)
@@ -170,7 +163,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J17_FactorySettings_Writes523()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.Click("cbt_Werkseinstellung_programmieren")
             Assert.AreEqual({"1"}, d.Writes("523.0"))
         End Using
@@ -178,7 +171,7 @@ Public Class SettingsTests
 
     <Test>
     Public Sub J18_EncoderReset_PressRelease_AndRefusedWhileEnabled()
-        Using d As New Drive(), t As Tool = Connected(d)
+        Using d As New Drive(), t As Tool = Tool.Connected()
             d.Clear()
             t.Press("cbt_Reset_Encoder")
             Assert.AreEqual({"61"}, d.Writes("480.10"))
@@ -188,7 +181,7 @@ Public Class SettingsTests
             Assert.AreEqual({"61", "0"}, d.Writes("480.10"))
             Tool.WaitFor(Function() d.Lines().Last().Contains("cw 047E"))
         End Using
-        Using d As New Drive("741.0 4"), t As Tool = Connected(d)
+        Using d As New Drive("741.0 4"), t As Tool = Tool.Connected()
             t.Press("cbt_Reset_Encoder")
             Assert.AreEqual("Please remove the enable drive signal !", t.Messages.Single())
             Assert.IsEmpty(d.Writes("480.10").Where(Function(v) v = "61"))
@@ -199,7 +192,8 @@ Public Class SettingsTests
     Public Sub J23_J24_SaveAndLoadSettings()
         Dim File As String = IO.Path.Combine(IO.Path.GetTempPath(), "tordario-test.RMT")
         IO.File.Delete(File)
-        Using d As New Drive(), t As Tool = Connected(d)
+        IO.File.Delete(File & "2")
+        Using d As New Drive(), t As Tool = Tool.Connected()
             t.FileName = File
             t.Click("Save")
             Dim Lines() As String = IO.File.ReadAllLines(File)
@@ -208,11 +202,15 @@ Public Class SettingsTests
             StringAssert.StartsWith("HC@", Lines.Last())
         End Using
         Using t As New Tool()
+            t.FileName = File & "2"
+            t.Click("Save")
+            Assert.AreEqual("No ""Online-Data"" will be stored", t.Messages.Single())
+            StringAssert.StartsWith("HC@", IO.File.ReadAllLines(File & "2").Last())
             t.FileName = File
             t.Click("Load_File")
             Assert.IsTrue(t.Box("cb_FC_205E").Checked)
             Assert.AreEqual("190", t("txt_IW_PME_Pos_Ausgefahren").Text)
-            Assert.IsEmpty(t.Messages)
+            Assert.AreEqual(1, t.Messages.Count)
         End Using
         IO.File.WriteAllLines(File, IO.File.ReadAllLines(File).Select(Function(l) l.Replace("cb_FC_205E;-1", "cb_FC_205E;0")))
         Using t As New Tool()
