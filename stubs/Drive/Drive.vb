@@ -85,11 +85,7 @@ Module Drive
     ''' a new check byte. A telegram with a wrong check byte gets no answer.
     ''' </summary>
     Function Serve(ByVal Telegram() As Byte, ByVal Length As Integer) As Byte()
-        Dim Check As Byte = 0
-        For i As Integer = 0 To Length - 2
-            Check = Check Xor Telegram(i)
-        Next
-        If Check <> Telegram(Length - 1) Then Return Nothing
+        If CheckByte(Telegram, Length) <> Telegram(Length - 1) Then Return Nothing
 
         Dim Kind As Integer = Telegram(3) >> 4
         Dim Key As String = ((Telegram(3) And &HF) * 256 + Telegram(4)) & "." & (Telegram(5) * 256 + Telegram(6))
@@ -114,12 +110,17 @@ Module Drive
                 Console.WriteLine("write {0} = {1} dw cw {2:X4} sp {3}", Key, Table(Key), ControlWord, SetPoint)
         End Select
 
-        Check = 0
-        For i As Integer = 0 To Length - 2
-            Check = Check Xor Answer(i)
-        Next
-        Answer(Length - 1) = Check
+        Answer(Length - 1) = CheckByte(Answer, Length)
         Return Answer
+    End Function
+
+    ''' <summary>The XOR of all bytes of a telegram before its last one.</summary>
+    Function CheckByte(ByVal Telegram() As Byte, ByVal Length As Integer) As Byte
+        Dim Check As Byte = 0
+        For i As Integer = 0 To Length - 2
+            Check = Check Xor Telegram(i)
+        Next
+        Return Check
     End Function
 
 End Module
