@@ -226,6 +226,9 @@ Partial Public Class frm_WelletraTool
             Handles pg_Connection.Enter
         ' The port list is rebuilt each time the page is entered, so ports added meanwhile appear.
         ' The COM1 and 38400 defaults are then replaced by the settings of an already open port.
+        ' Mono also raises Enter on focus changes inside the page, so only an entry from outside counts.
+        If pg_Connection_left = False Then Exit Sub
+        pg_Connection_left = False
         ComboBox_Com_Port.Items.Clear()
         myPort = IO.Ports.SerialPort.GetPortNames()
         ComboBox_Com_Port.Items.AddRange(myPort)
@@ -237,6 +240,12 @@ Partial Public Class frm_WelletraTool
             ComboBox_BaudRate.Text = sp_ComConnection.BaudRate
         End If
 
+    End Sub
+
+    Private pg_Connection_left As Boolean = True
+
+    Private Sub pg_Connection_Leave(sender As System.Object, e As System.EventArgs) Handles pg_Connection.Leave
+        pg_Connection_left = True
     End Sub
 
     Private Sub cbt_8_position_Click(sender As System.Object,

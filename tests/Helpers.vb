@@ -160,11 +160,12 @@ Public Class Tool
         Return CType(Me("tab_Main"), TabControl).TabPages
     End Function
 
-    ''' <summary>Picks the stand-in's port on the Connection page and connects.</summary>
+    ''' <summary>Picks the stand-in's port on the Connection page and connects, the focus moving as clicks move it.</summary>
     Public Sub Connect()
-        Raise(Me("pg_Connection"), "OnEnter", EventArgs.Empty)
+        Me("ComboBox_Com_Port").Focus()
         CType(Me("ComboBox_Com_Port"), ComboBox).SelectedItem = Drive.Port
         Assert.AreEqual(Drive.Port, Me("ComboBox_Com_Port").Text)
+        Me("cbt_Serial_Connect").Focus()
         Click("cbt_Serial_Connect")
     End Sub
 
