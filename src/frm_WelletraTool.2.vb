@@ -466,11 +466,11 @@ dc:
                         secondbefore = secondafter
                     End While
 
-                    ' A write timeout shows a message and closes the port via com_port_close
-                    ' instead of ending the program.
+                    ' A write timeout closes the port via com_port_close, which stops the refresh
+                    ' timer before the modal message, instead of ending the program.
                     If secondcount >= Serial_Time_Out_Time Then
-                        MsgBox("Timeout serial communication (WriteDW). Check connection")
                         com_port_close()
+                        MsgBox("Timeout serial communication (WriteDW). Check connection")
                     Else
 
 
@@ -607,8 +607,8 @@ dc:
                     End While
 
                     If secondcount >= Serial_Time_Out_Time Then
-                        MsgBox("Timeout serial communication (WriteW). Check connection")
                         com_port_close()
+                        MsgBox("Timeout serial communication (WriteW). Check connection")
                     Else
 
                         LaufIndex_Read_Serial = 0

@@ -79,6 +79,9 @@ Public Class Tool
     ''' <summary>The file a Save or Open dialog is answered with.</summary>
     Public FileName As String
     Private Answered As Form
+    ''' <summary>How long a message box stays open before it is answered, as a user reading it does.</summary>
+    Public AnswerAfter As Integer = 0
+    Private ReadOnly Opened As New Dictionary(Of Form, Stopwatch)
     Private WithEvents Closer As New Timer() With {.Interval = 50}
 
     Public Sub New()
@@ -90,6 +93,9 @@ Public Class Tool
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If Box.GetType().Name = "MessageBoxForm" Then
+                If Not Opened.ContainsKey(Box) Then Opened(Box) = Stopwatch.StartNew()
+                If Opened(Box) Is Nothing OrElse Opened(Box).ElapsedMilliseconds < AnswerAfter Then Continue For
+                Opened(Box) = Nothing
                 Messages.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
                 Box.Close()
             ElseIf Box.GetType().Name = "DialogForm" AndAlso Box IsNot Answered Then

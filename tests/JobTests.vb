@@ -68,10 +68,12 @@ Public Class JobTests
     <Test>
     Public Sub J5_WriteWithoutAnswer_TimesOutAndDisconnects()
         Using d As New Drive(), t As Tool = Tool.Connected()
-            CType(t("tim_RefreshValues"), Timer).Enabled = False
+            t.AnswerAfter = 2 * CType(t("tim_RefreshValues"), Timer).Interval
+            t.Show("pg_CustomerSettings")
             d.Silence()
-            t.Click("cbt_Werkseinstellung_programmieren")
-            Assert.AreEqual("Timeout serial communication (WriteW). Check connection", t.Messages(0))
+            t.Click("cbt_CustSett_Send")
+            Assert.AreEqual("Timeout serial communication (WriteDW). Check connection", t.Messages(0))
+            Assert.IsFalse(t.Messages.Any(Function(m) m.StartsWith("Timeout serial communication (Read)")))
             Assert.IsFalse(CType(t("sp_ComConnection"), IO.Ports.SerialPort).IsOpen)
             Assert.IsTrue(CType(t("cbt_Serial_Connect"), Button).Enabled)
             Assert.IsFalse(CType(t("cbt_Serial_Disconnect"), Button).Enabled)

@@ -136,6 +136,7 @@ Public Class SettingsTests
             Assert.AreEqual({"30"}, d.Writes("203.0"))
             Assert.AreEqual({"150000"}, d.Writes("615.0"))
             Assert.IsEmpty(d.Writes("204.0"))
+            Assert.IsEmpty(d.Writes("557.0"))
             Assert.AreEqual({"0"}, d.Writes("613.54"))
             Assert.Less(Array.FindIndex(d.Lines(), Function(l) l.StartsWith("write 203.0")), Array.FindIndex(d.Lines(), Function(l) l.StartsWith("write 613.54")))
             Tool.WaitFor(Function() t("txt_IW_ParA_M_Nennstrom").Text = "3")
