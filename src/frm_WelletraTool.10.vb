@@ -26,8 +26,8 @@ Err_Handler:
     ''' <summary>
     ''' Sends the edited parameters to the device. Most fields are written only when they differ
     ''' from their read-back text box, and are then reset to white. An error in any step jumps to
-    ''' the handler and ends the send silently. Writes already made stay on the device, and later
-    ''' fields keep their yellow colour.
+    ''' the handler and ends the send with a message. Writes already made stay on the device, and
+    ''' later fields keep their yellow colour.
     ''' </summary>
     Private Sub cbt_WelletraSett_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_WelletraSett_Send.Click
         ' Hier werden alle WELLETRA-Parameter an den USB-Bus weitergegeben
@@ -191,7 +191,7 @@ Err_Handler:
         End If
 
           '03.02.2017
-        If cbo_ParA_M_Motorschaltung.SelectedValue <> txt_IW_ParA_M_Motorschaltung.Text Then
+        If cbo_ParA_M_Motorschaltung.Text <> txt_IW_ParA_M_Motorschaltung.Text Then
             ' The position of the selected entry is sent, not its text. Reordering the combo
             ' entries changes the value written.
             Convert_Input_W(cbo_ParA_M_Motorschaltung.SelectedIndex, 1, x1, x2)
@@ -229,7 +229,7 @@ Err_Handler:
             nud_ParA_Geber_Motor_Untersetzung.BackColor = Color.White
         End If
 
-        If cbo_ParA_Rotation_A_B.SelectedValue <> txt_IW_ParA_Rotation_A_B.Text Then
+        If cbo_ParA_Rotation_A_B.Text <> txt_IW_ParA_Rotation_A_B.Text Then
             ' Unlike the other combo boxes, this sends the displayed text, so that text must be
             ' numeric.
             Convert_Input_W(cbo_ParA_Rotation_A_B.Text, 1, x1, x2)
@@ -238,7 +238,7 @@ Err_Handler:
         End If
 
           '03.02.2017
-        If cbo_ParA_Motor_Parameteridentifikation.SelectedValue <> txt_IW_ParA_Motor_Parameteridentifikation.Text Then
+        If cbo_ParA_Motor_Parameteridentifikation.Text <> txt_IW_ParA_Motor_Parameteridentifikation.Text Then
             Convert_Input_W(cbo_ParA_Motor_Parameteridentifikation.SelectedIndex, 1, x1, x2)
             WriteParameterW(&HDC, 0, x1, x2)
             cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.White
@@ -246,7 +246,7 @@ Err_Handler:
 
 
          '03.02.2017
-        If cbo_ParA_Motor_Parameteridentifikation.SelectedValue <> txt_IW_ParA_Motor_Parameteridentifikation.Text Then
+        If cbo_ParA_Motor_Parameteridentifikation.Text <> txt_IW_ParA_Motor_Parameteridentifikation.Text Then
             Convert_Input_W(cbo_ParA_Motor_Parameteridentifikation.SelectedIndex, 1, x1, x2)
             WriteParameterW(&HDC, 0, x1, x2)
             cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.White
@@ -293,8 +293,9 @@ Err_Handler:
         Transfer_Version_Optionpackets()
 
         Exit Sub
-' Errors end here without a message.
+' Errors end here with a message.
 Err_Handler:
+        MsgBox("Sending stopped by an error: " & Err.Description & vbNewLine & "The parameters after it were not written.")
     End Sub
 
     ''' <summary>
@@ -414,7 +415,8 @@ Err_Handler:
 
     ''' <summary>
     ''' Restores every field from its read-back text box and sets it back to white. Errors jump to
-    ''' the handler. Fields after the failing one keep their edited values and colours.
+    ''' the handler, which names them. Fields after the failing one keep their edited values and
+    ''' colours.
     ''' </summary>
     Private Sub cbt_WelletraSett_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_WelletraSett_Cancel.Click
         ' Änderungen ablehnen für alle Parameter
@@ -482,8 +484,8 @@ Err_Handler:
         nud_ParA_Geber_Motor_Untersetzung.Value = txt_IW_ParA_Geber_Motor_Untersetzung.Text
 
         cbo_ParA_Rotation_A_B.BackColor = Color.White
-        ' This selects by value, while the other two combo boxes are restored through their text.
-        cbo_ParA_Rotation_A_B.SelectedValue = txt_IW_ParA_Rotation_A_B.Text
+        ' The read value is one of the item texts, so setting Text selects that item.
+        cbo_ParA_Rotation_A_B.Text = txt_IW_ParA_Rotation_A_B.Text
 
         cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.White
         cbo_ParA_Motor_Parameteridentifikation.Text = ""
@@ -505,6 +507,7 @@ Err_Handler:
 
         Exit Sub
 Err_Handler:
+        MsgBox("Cancel stopped by an error: " & Err.Description & vbNewLine & "The fields after it keep their edited values.")
     End Sub
 
     ''' <summary>

@@ -337,8 +337,8 @@ Partial Public Class frm_WelletraTool
         Next
         Call WelletraCylinderSettings_CheckedBoxes()
 
-
-        If Load_File_Twice = 1 Then
+        ' The pages are put back after the second pass, which opened with every page added.
+        If Load_File_Twice = 0 Then
 
             '*------------------------------------------------------------------------------*
             '* Change tabpage                  
@@ -613,6 +613,7 @@ Partial Public Class frm_WelletraTool
                 Save_txt_IW_Para_min_pos = CInt(txt_IW_ParA_min_Pos.Text)
                 Call ReadParameterDW(615, 0, 1000, txt_IW_ParA_max_Pos.Text)
                 Save_txt_IW_Para_max_pos = CInt(txt_IW_ParA_max_Pos.Text)
+                Save_txt_IW_Para_pos_saved = True
 
                 Call ReadParameterDW(601, 0, 1000, current_pos)
                 Call Add_Offset(current_pos)
@@ -646,6 +647,7 @@ Partial Public Class frm_WelletraTool
                 Save_txt_IW_Para_min_pos = CInt(txt_IW_ParA_min_Pos.Text)
                 Call ReadParameterDW(615, 0, 1000, txt_IW_ParA_max_Pos.Text)
                 Save_txt_IW_Para_max_pos = CInt(txt_IW_ParA_max_Pos.Text)
+                Save_txt_IW_Para_pos_saved = True
 
                 Call ReadParameterDW(601, 0, 1000, current_pos)
                 Call Add_Offset(current_pos)
@@ -666,7 +668,9 @@ Partial Public Class frm_WelletraTool
             End If
         End If
 
-        If CB_Bigger_Range.Checked = False Then
+        ' The limits are restored only when checking the box saved them.
+        If CB_Bigger_Range.Checked = False And Save_txt_IW_Para_pos_saved Then
+            Save_txt_IW_Para_pos_saved = False
             '*------------------------------------------------------------------------------*
             '* Reset direction to default                                                   *
             '*------------------------------------------------------------------------------* 

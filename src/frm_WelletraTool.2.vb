@@ -25,6 +25,7 @@ Partial Public Class frm_WelletraTool
     Public NormalInterval As Integer = 500
     Public FastInterval As Integer = 200
     Public EM_No_Bus_Module_Show_only_one_time As Integer = 0
+    Public EM_Refresh_Error_Show_only_one_time As Integer = 0
 
     Public All_values_read As Integer = 0
 
@@ -98,6 +99,7 @@ Partial Public Class frm_WelletraTool
             cbt_Serial_Disconnect.Enabled = True
 
             EM_No_Bus_Module_Show_only_one_time = 0
+            EM_Refresh_Error_Show_only_one_time = 0
             If sp_ComConnection.IsOpen Then
                 StopToJog()
                 ReadParameterDW(613, 25, 1, Par_613_25)
@@ -426,7 +428,7 @@ dc:
             SetPointByte_2 = SetPoint1.HighByte
             TelegramCheckByte = ADR_Byte_1 Xor ADR_Byte_2 Xor ADR_Byte_3 Xor ADR_Byte_4 Xor Sub_ADR_Byte_1 Xor Sub_ADR_Byte_2 Xor Parameter_Byte_1 Xor Parameter_Byte_2 Xor Parameter_Byte_3 Xor Parameter_Byte_4 Xor Parameter_Byte_5 Xor ControlByte Xor StateByte Xor SetPointByte_1 Xor SetPointByte_2
 
-            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(15) = CheckReadSerial) And sp_ComConnection.IsOpen
+            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(15) = CheckReadSerial) And sp_ComConnection.IsOpen And data_transfer_disabeled = False
 
                 For i As Integer = 0 To 10 Step +1
                     ByteAnzahl = ByteAnzahl + 1 + 25
@@ -453,8 +455,8 @@ dc:
 
                 Dim Telegramview_Write() As Byte = Telegrammview_Write_Serial
 
-                ' When transfer is disabled nothing is sent, and the loop keeps comparing the
-                ' same zero buffer.
+                ' While transfer is disabled the loop does not run, so nothing is sent and the
+                ' check below reports the write as not ok.
                 If data_transfer_disabeled = False Then
                     sp_ComConnection.Write(Telegramview_Write, 0, 16)
 
@@ -570,7 +572,7 @@ dc:
 
             ' This uses the same echo and check-byte test as the 4-byte methods, but on the
             ' 14-byte layout.
-            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(13) = CheckReadSerial) And sp_ComConnection.IsOpen
+            While Not (datreadfromserial(0) = ADR_Byte_1 And datreadfromserial(1) = ADR_Byte_2 And datreadfromserial(2) = ADR_Byte_3 And datreadfromserial(4) = Sub_ADR_Byte_1 And datreadfromserial(5) = Sub_ADR_Byte_2 And datreadfromserial(6) = Parameter_Byte_1 And datreadfromserial(13) = CheckReadSerial) And sp_ComConnection.IsOpen And data_transfer_disabeled = False
 
                 For i As Integer = 0 To 10 Step +1
                     ByteAnzahl = ByteAnzahl + 1 + 25

@@ -26,21 +26,27 @@ Partial Public Class frm_WelletraTool
 
                 'Copy Processdata
                 'Clean and copy process data
+                ' The slots are saved in 613 subindexes 26 to 28, from which StopToJog restores them.
                 ReadParameterDW(546, 0, 1, PositionOffset)
+                WriteParameterDW(613, 26, Val(PositionOffset))
 
                 ' Only types 2 and 5 are handled. Type 2 uses subindexes 0, 4 and 8 of 546, type 5
                 ' uses 546, 547 and 548 at subindex 0, and any other value skips these steps.
                 If Type_of_FC = 2 Then
                     ReadParameterDW(546, 4, 1, PositionOffset)
+                    WriteParameterDW(613, 27, Val(PositionOffset))
                 End If
                 If Type_of_FC = 5 Then
                     ReadParameterDW(547, 0, 1, PositionOffset)
+                    WriteParameterDW(613, 27, Val(PositionOffset))
                 End If
                 If Type_of_FC = 2 Then
                     ReadParameterDW(546, 8, 1, PositionOffset)
+                    WriteParameterDW(613, 28, Val(PositionOffset))
                 End If
                 If Type_of_FC = 5 Then
                     ReadParameterDW(548, 0, 1, PositionOffset)
+                    WriteParameterDW(613, 28, Val(PositionOffset))
                 End If
 
                 ' The process data slots below are rewritten while 560 is 0. It is set back to 1
@@ -144,19 +150,24 @@ Partial Public Class frm_WelletraTool
                 'Clean and copy process data
                 If Type_of_FC = 2 Or Type_of_FC = 5 Then
                     ReadParameterDW(546, 0, 1, PositionOffset)
+                    WriteParameterDW(613, 26, Val(PositionOffset))
                 End If
 
                 If Type_of_FC = 2 Then
                     ReadParameterDW(546, 4, 1, PositionOffset)
+                    WriteParameterDW(613, 27, Val(PositionOffset))
                 End If
                 If Type_of_FC = 5 Then
                     ReadParameterDW(547, 0, 1, PositionOffset)
+                    WriteParameterDW(613, 27, Val(PositionOffset))
                 End If
                 If Type_of_FC = 2 Then
                     ReadParameterDW(546, 8, 1, PositionOffset)
+                    WriteParameterDW(613, 28, Val(PositionOffset))
                 End If
                 If Type_of_FC = 5 Then
                     ReadParameterDW(548, 0, 1, PositionOffset)
+                    WriteParameterDW(613, 28, Val(PositionOffset))
                 End If
 
                 WriteParameterW(560, 0, 0)

@@ -9,8 +9,8 @@ Partial Public Class frm_WelletraTool
 
 
         ' Any runtime error, such as text that will not convert to a number or a combo index out
-        ' of range, jumps to ende. It skips every remaining step of this tick, including switching
-        ' the timer back on after the read block.
+        ' of range, jumps to ende. It skips every remaining step of this tick; ende reports it once
+        ' per connection and switches the timer back on while the port is open.
         On Error GoTo ende
 
         ' Used first as the bar location and then reused as its size.
@@ -1062,9 +1062,9 @@ Partial Public Class frm_WelletraTool
 
         ' Clears both out-of-range latches. With CB_Bigger_Range checked, this needs a latch to be
         ' set and the actual position to lie strictly between the saved min and max. Unchecked, it
-        ' needs only that no 147/148 error is shown, including the comma form of the factor 10
-        ' reading.
-        If ((CB_Bigger_Range.Checked And ((txt_IW_Position.Text > Save_txt_IW_Para_min_pos) And (txt_IW_Position.Text < Save_txt_IW_Para_max_pos))) And (Out_Of_Pos_High = 1 Or Out_Of_Pos_Low = 1)) Or (Not CB_Bigger_Range.Checked And (txt_IW_Stoerung_aktuell.Text <> "147" And txt_IW_Stoerung_aktuell.Text <> "14,7" And txt_IW_Stoerung_aktuell.Text <> "148" And txt_IW_Stoerung_aktuell.Text <> "14,8")) Then
+        ' needs only that no 147/148 error is shown, including the comma and point forms of the
+        ' factor 10 reading.
+        If ((CB_Bigger_Range.Checked And ((txt_IW_Position.Text > Save_txt_IW_Para_min_pos) And (txt_IW_Position.Text < Save_txt_IW_Para_max_pos))) And (Out_Of_Pos_High = 1 Or Out_Of_Pos_Low = 1)) Or (Not CB_Bigger_Range.Checked And (txt_IW_Stoerung_aktuell.Text <> "147" And txt_IW_Stoerung_aktuell.Text <> "14,7" And txt_IW_Stoerung_aktuell.Text <> "14.7" And txt_IW_Stoerung_aktuell.Text <> "148" And txt_IW_Stoerung_aktuell.Text <> "14,8" And txt_IW_Stoerung_aktuell.Text <> "14.8")) Then
             CB_Bigger_Range.Checked = False
             CB_Bigger_Range.Visible = False
             Out_Of_Pos_High = 0
@@ -1183,8 +1183,8 @@ Partial Public Class frm_WelletraTool
         pb_CylinderMove.Size = Position_Box_Location
 
         ' The timer was switched off before the reads, so no further Tick fires while this pass
-        ' talks to the drive. The field-bus message boxes above also run while it is off. This is
-        ' the only place in this handler that turns it back on.
+        ' talks to the drive. The field-bus message boxes above also run while it is off. Apart
+        ' from ende after an error, this is the only place in this handler that turns it back on.
         tim_RefreshValues.Enabled = True
 
 
@@ -1395,7 +1395,11 @@ Partial Public Class frm_WelletraTool
         Exit Sub
 
 ende:
-
+        If EM_Refresh_Error_Show_only_one_time = 0 Then
+            EM_Refresh_Error_Show_only_one_time = 1
+            MsgBox("Reading the values failed: " & Err.Description)
+        End If
+        tim_RefreshValues.Enabled = sp_ComConnection.IsOpen
 
     End Sub
 

@@ -367,7 +367,7 @@ PROC_ERR:
     End Sub
 
     Private Sub cbt_CustSett_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustSett_Send.Click
-        ' An error jumps to the empty handler and silently skips every later write. Parameters
+        ' An error jumps to the handler, which names it and skips every later write. Parameters
         ' written before it stay on the drive and are already white, while fields after it keep
         ' their highlight.
         On Error GoTo PROC_ERR
@@ -496,6 +496,7 @@ PROC_ERR:
         Exit Sub
 
 PROC_ERR:
+        MsgBox("Sending stopped by an error: " & Err.Description & vbNewLine & "The parameters after it were not written.")
 
     End Sub
 
@@ -519,6 +520,8 @@ PROC_ERR:
         nud_PME_Rueckmeldung_VorPosAusgefahren.Value = txt_IW_PME_Rueckmeldung_Vor_PosAusgefahren.Text
         nud_PME_Max_Frequenz.BackColor = Color.White
         nud_PME_Max_Frequenz.Value = txt_IW_PME_max_Frequenz.Text
+        nud_PME_Max_Force.BackColor = Color.White
+        nud_PME_Max_Force.Value = txt_IW_PME_max_Force.Text
         nud_PME_Beschleunigung.BackColor = Color.White
         nud_PME_Beschleunigung.Value = txt_IW_PME_Beschleunigung.Text
         nud_PME_Verzoegerung.BackColor = Color.White
@@ -614,7 +617,7 @@ PROC_ERR:
     Private Sub cbo_PME_Motor_Parameteridentifikation_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_PME_Motor_Parameteridentifikation.SelectedIndexChanged
         On Error GoTo PROC_ERR
 
-        If cbo_PME_Motor_Parameteridentifikation.SelectedValue <> txt_IW_PME_Motor_Parameteridentifikation.Text Then
+        If cbo_PME_Motor_Parameteridentifikation.Text <> txt_IW_PME_Motor_Parameteridentifikation.Text Then
 
             cbo_PME_Motor_Parameteridentifikation.BackColor = Color.Yellow
         Else

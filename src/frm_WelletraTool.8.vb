@@ -6,7 +6,7 @@ Partial Public Class frm_WelletraTool
     ''' successful write, the control is reset to white.
     ''' </summary>
     Private Sub cbt_CustAdvSett_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Send.Click
-        ' Any runtime error jumps to Fehlermeldung, which ends the sub without a message. A
+        ' Any runtime error jumps to Fehlermeldung, which ends the sub with a message. A
         ' non-numeric IW text or a failing write stops the loop there. The parameters further down
         ' are then not sent, and their boxes keep their color.
         On Error GoTo Fehlermeldung
@@ -81,7 +81,7 @@ Partial Public Class frm_WelletraTool
 
 
         'Parameter 220 - Motor_Parameteridentifikation
-        If cbo_PME_Motor_Parameteridentifikation.SelectedValue <> txt_IW_PME_Motor_Parameteridentifikation.Text Then
+        If cbo_PME_Motor_Parameteridentifikation.Text <> txt_IW_PME_Motor_Parameteridentifikation.Text Then
             ' The factor 1 is passed for parameter 220, unlike the other word parameters.
             Convert_Input_W(cbo_PME_Motor_Parameteridentifikation.SelectedIndex, 1, ByteHigh, ByteLow)
             WriteParameterW(220, 0, ByteHigh, ByteLow)
@@ -92,6 +92,7 @@ Partial Public Class frm_WelletraTool
         Exit Sub
 
 Fehlermeldung:
+        MsgBox("Sending stopped by an error: " & Err.Description & vbNewLine & "The parameters after it were not written.")
 
     End Sub
 
@@ -172,6 +173,14 @@ Fehlermeldung:
         'Parameter 625 - Hysterese (Digital Output)
         nud_PME_HystereseDigitalOutput.BackColor = Color.White
         nud_PME_HystereseDigitalOutput.Value = CDec(txt_IW_PME_HystereseDigitalOutput.Text)
+
+        'Parameter 107 - Bremseneinfallzeit
+        nud_PME_Bremseneinfallzeit.BackColor = Color.White
+        nud_PME_Bremseneinfallzeit.Value = CDec(txt_IW_PME_Bremseneinfallzeit.Text)
+
+        'Parameter 114 - Bremsenlüftzeit
+        nud_PME_Bremsenlueftzeit.BackColor = Color.White
+        nud_PME_Bremsenlueftzeit.Value = CDec(txt_IW_PME_Bremsenlueftzeit.Text)
 
         'Parameter 220 - Motor_Parameteridentifikation
         cbo_PME_Motor_Parameteridentifikation.BackColor = Color.White

@@ -6,7 +6,7 @@ Partial Public Class frm_WelletraTool
 
     ''' <summary>
     ''' Sends every bus selection to the drive in a fixed order. On any error, control jumps to
-    ''' weiter and the remaining writes are skipped without a message. Writes already sent stay on
+    ''' weiter, which names it, and the remaining writes are skipped. Writes already sent stay on
     ''' the device, and their boxes stay white.
     ''' </summary>
     Private Sub cbt_BusPara_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_BusPara_Send.Click
@@ -146,6 +146,7 @@ Partial Public Class frm_WelletraTool
         nud_ParA_SpeicherMode_BP.BackColor = Color.White
         Exit Sub
 weiter:
+        MsgBox("Sending stopped by an error: " & Err.Description & vbNewLine & "The parameters after it were not written.")
     End Sub
 
     ''' <summary>
@@ -432,9 +433,9 @@ weiter:
     Private Sub cbo_ParA_M_Motorschaltung_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_ParA_M_Motorschaltung.SelectedIndexChanged
         On Error GoTo weiter
 
-        ' This compares SelectedValue, not SelectedIndex, so the result depends on what the combo
-        ' holds as its value. An error in the comparison leaves the colour unchanged.
-        If cbo_ParA_M_Motorschaltung.SelectedValue <> txt_IW_ParA_M_Motorschaltung.Text() Then
+        ' This compares the shown text, not SelectedIndex, with the read-back item text. An error
+        ' in the comparison leaves the colour unchanged.
+        If cbo_ParA_M_Motorschaltung.Text <> txt_IW_ParA_M_Motorschaltung.Text() Then
             cbo_ParA_M_Motorschaltung.BackColor = Color.Yellow
         Else
             cbo_ParA_M_Motorschaltung.BackColor = Color.White
@@ -505,12 +506,12 @@ weiter:
     End Sub
 
     ''' <summary>
-    ''' The rotation direction is compared through SelectedValue in the same way as the motor
+    ''' The rotation direction is compared through its text in the same way as the motor
     ''' connection.
     ''' </summary>
     Private Sub cbo_ParA_Rotation_A_B_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_ParA_Rotation_A_B.SelectedIndexChanged
         On Error GoTo weiter
-        If cbo_ParA_Rotation_A_B.SelectedValue <> txt_IW_ParA_Rotation_A_B.Text() Then
+        If cbo_ParA_Rotation_A_B.Text <> txt_IW_ParA_Rotation_A_B.Text() Then
             cbo_ParA_Rotation_A_B.BackColor = Color.Yellow
         Else
             cbo_ParA_Rotation_A_B.BackColor = Color.White
@@ -521,7 +522,7 @@ weiter:
 
     Private Sub cbo_ParA_Motor_Parameteridentifikation_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_ParA_Motor_Parameteridentifikation.SelectedIndexChanged
         On Error GoTo weiter
-        If cbo_ParA_Motor_Parameteridentifikation.SelectedValue <> txt_IW_ParA_Motor_Parameteridentifikation.Text() Then
+        If cbo_ParA_Motor_Parameteridentifikation.Text <> txt_IW_ParA_Motor_Parameteridentifikation.Text() Then
             cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.Yellow
         Else
             cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.White

@@ -31,6 +31,7 @@ Partial Public Class frm_WelletraTool
 
     Dim Save_txt_IW_Para_max_pos As Integer 'für Kalibrierung
     Dim Out_Of_Pos_High As Integer
+    Dim Save_txt_IW_Para_pos_saved As Boolean 'min/max above hold the limits to restore
 
     Dim temp_min_pos As Integer
     Dim temp_min_pos_string As String

@@ -74,7 +74,7 @@ Public Class DriveTests
 
     <Test>
     Public Sub J19_J25_Jog_PressSendsSequenceAndBits_ReleaseRestores()
-        Using d As New Drive(), t As Tool = Tool.Connected()
+        Using d As New Drive("546.4 5"), t As Tool = Tool.Connected()
             d.Clear()
             t.Press("btnJogLeft")
             Assert.AreEqual({"56", "59"}, d.Writes("480.10"))
@@ -86,6 +86,7 @@ Public Class DriveTests
             Tool.WaitFor(Function() d.Lines().Last().EndsWith("cw 057F sp 6538"))
             t.Release("btnJogLeft")
             Assert.AreEqual("1", d.Writes("509.0").Last())
+            Assert.AreEqual("5", d.Writes("546.4").Last())
             Assert.AreEqual("500", t("Label17").Text)
             Assert.IsTrue(d.Lines().Last().Contains("cw 047E"))
         End Using

@@ -63,6 +63,12 @@ Public Class JobTests
             Assert.AreEqual(Base.Top - 325 * 123.456 / 200, Bar.Top, 1)
             Assert.AreEqual(Base.Top, Bar.Bottom)
         End Using
+        ' A value that the first tick cannot show is reported once, and polling goes on.
+        Using d As New Drive("220.0 2"), t As New Tool()
+            t.Connect()
+            Tool.WaitFor(Function() d.Lines().Count(Function(l) l.StartsWith("read 220.0")) >= 3)
+            StringAssert.StartsWith("Reading the values failed", t.Messages.Single())
+        End Using
     End Sub
 
     <Test>

@@ -41,9 +41,11 @@ Public Class SettingsTests
             t.Show("pg_CustomerSettings")
             Dim Retracted As NumericUpDown = Nud(t, "nud_PME_Pos_Eingefahren")
             Retracted.Value = 12
+            Nud(t, "nud_PME_Max_Force").Value = 50
             Assert.AreEqual(Color.Yellow, Retracted.BackColor)
             t.Click("cbt_CustSett_Cancel")
             Assert.AreEqual(10D, Retracted.Value)
+            Assert.AreEqual(80D, Nud(t, "nud_PME_Max_Force").Value)
             Assert.AreEqual(Color.White, Retracted.BackColor)
             Retracted.Value = 12
             t.Box("cb_option_speed").Checked = True
@@ -86,8 +88,15 @@ Public Class SettingsTests
             t.Enter("tb_password", "1010")
             t.Show("pg_CustomerAdvancedSettings")
             Tool.WaitFor(Function() t("txt_IW_PME_Pfaktor").Text = "5")
+            Nud(t, "nud_PME_Bremseneinfallzeit").Value = 0.5D
             t.Click("cbt_CustAdvSett_Cancel")
             Assert.AreEqual(5D, Nud(t, "nud_PME_Pfaktor").Value)
+            Assert.AreEqual(0.1D, Nud(t, "nud_PME_Bremseneinfallzeit").Value)
+            Dim Identification As ComboBox = CType(t("cbo_PME_Motor_Parameteridentifikation"), ComboBox)
+            Identification.SelectedIndex = 1
+            Assert.AreEqual(Color.Yellow, Identification.BackColor)
+            Identification.SelectedIndex = 0
+            Assert.AreEqual(Color.White, Identification.BackColor)
             Nud(t, "nud_PME_Pfaktor").Value = 7
             Nud(t, "nud_PME_Range_Aout").Value = 0
             d.Clear()
@@ -95,6 +104,8 @@ Public Class SettingsTests
             Assert.AreEqual({"70"}, d.Writes("611.0"))
             Assert.AreEqual({"0"}, d.Writes("613.61"))
             Assert.IsEmpty(d.Writes("612.0"))
+            Assert.IsEmpty(d.Writes("107.0"))
+            Assert.IsEmpty(d.Writes("220.0"))
         End Using
     End Sub
 
@@ -137,6 +148,8 @@ Public Class SettingsTests
             Assert.AreEqual({"150000"}, d.Writes("615.0"))
             Assert.IsEmpty(d.Writes("204.0"))
             Assert.IsEmpty(d.Writes("557.0"))
+            Assert.IsEmpty(d.Writes("207.0"))
+            Assert.IsEmpty(d.Writes("220.0"))
             Assert.AreEqual({"0"}, d.Writes("613.54"))
             Assert.Less(Array.FindIndex(d.Lines(), Function(l) l.StartsWith("write 203.0")), Array.FindIndex(d.Lines(), Function(l) l.StartsWith("write 613.54")))
             Tool.WaitFor(Function() t("txt_IW_ParA_M_Nennstrom").Text = "3")
@@ -211,6 +224,8 @@ Public Class SettingsTests
             t.Click("Load_File")
             Assert.IsTrue(t.Box("cb_FC_205E").Checked)
             Assert.AreEqual("190", t("txt_IW_PME_Pos_Ausgefahren").Text)
+            Assert.AreEqual(5, t.Pages.Count)
+            Assert.IsFalse(t.Pages.Contains(CType(t("pg_CylinderSettings"), TabPage)))
             Assert.AreEqual(1, t.Messages.Count)
         End Using
         IO.File.WriteAllLines(File, IO.File.ReadAllLines(File).Select(Function(l) l.Replace("cb_FC_205E;-1", "cb_FC_205E;0")))
