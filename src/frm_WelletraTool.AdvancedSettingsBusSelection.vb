@@ -11,20 +11,20 @@ Partial Public Class frm_WelletraTool
         ' are then not sent, and their boxes keep their color.
         On Error GoTo Fehlermeldung
 
-        Dim ByteHigh As String = ""
-        Dim ByteLow As String = ""
-        Dim WordHigh As String = ""
+        Dim strByte_1 As String = ""
+        Dim strByte_2 As String = ""
+        Dim strByte_3 As String = ""
         ' These four strings are reused for every parameter. Each write must directly follow its
         ' own Convert_Input call, or it would send the bytes of the previous parameter.
-        Dim WordLow As String = ""
+        Dim strByte_4 As String = ""
 
         'Parameter 613.61 - Reference Bay - Analpg Input Range
         If nud_PME_Range_Aout.Value <> CDbl(txt_IW_PME_Range_Aout.Text) Then
             ' The displayed Text, not Value, is passed on, so it carries the control's
             ' DecimalPlaces formatting. The factor differs per parameter: 1000 here, 10 for 611
             ' and 612, 100 for 625, 107 and 114, and 1 for 220.
-            Convert_Input_DW(nud_PME_Range_Aout.Text, 1000, ByteHigh, ByteLow, WordHigh, WordLow)
-            WriteParameterDW(613, 61, ByteHigh, ByteLow, WordHigh, WordLow)
+            Convert_Input_DW(nud_PME_Range_Aout.Text, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(613, 61, strByte_1, strByte_2, strByte_3, strByte_4)
 
             ' The IW text is not updated after the write. A later edit is still compared with the
             ' value read before this send.
@@ -33,48 +33,48 @@ Partial Public Class frm_WelletraTool
 
         'Parameter 613.62 - Reference Bay - Analpg Input Rotation
         If nud_PME_Rotation_Aout.Value <> CDbl(txt_IW_PME_Rotation_Aout.Text) Then
-            Convert_Input_DW(nud_PME_Rotation_Aout.Text, 1000, ByteHigh, ByteLow, WordHigh, WordLow)
-            WriteParameterDW(613, 62, ByteHigh, ByteLow, WordHigh, WordLow)
+            Convert_Input_DW(nud_PME_Rotation_Aout.Text, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(613, 62, strByte_1, strByte_2, strByte_3, strByte_4)
 
             nud_PME_Rotation_Aout.BackColor = Color.White
         End If
 
         'Parameter 611 - P-factor
         If nud_PME_Pfaktor.Value <> CDbl(txt_IW_PME_Pfaktor.Text) Then
-            Convert_Input_W(nud_PME_Pfaktor.Text, 10, ByteHigh, ByteLow)
-            WriteParameterW(611, 0, ByteHigh, ByteLow)
+            Convert_Input_W(nud_PME_Pfaktor.Text, 10, strByte_1, strByte_2)
+            WriteParameterW(611, 0, strByte_1, strByte_2)
 
             nud_PME_Pfaktor.BackColor = Color.White
         End If
 
         'Parameter 612 - Position Window
         If nud_PME_PositionWindow.Value <> CDbl(txt_IW_PME_PositionWindow.Text) Then
-            Convert_Input_W(nud_PME_PositionWindow.Text, 10, ByteHigh, ByteLow)
-            WriteParameterW(612, 0, ByteHigh, ByteLow)
+            Convert_Input_W(nud_PME_PositionWindow.Text, 10, strByte_1, strByte_2)
+            WriteParameterW(612, 0, strByte_1, strByte_2)
 
             nud_PME_PositionWindow.BackColor = Color.White
         End If
 
         'Parameter 625 - Hysterese (Digital Output)
         If nud_PME_HystereseDigitalOutput.Value <> CDbl(txt_IW_PME_HystereseDigitalOutput.Text) Then
-            Convert_Input_W(nud_PME_HystereseDigitalOutput.Text, 100, ByteHigh, ByteLow)
-            WriteParameterW(625, 0, ByteHigh, ByteLow)
+            Convert_Input_W(nud_PME_HystereseDigitalOutput.Text, 100, strByte_1, strByte_2)
+            WriteParameterW(625, 0, strByte_1, strByte_2)
 
             nud_PME_HystereseDigitalOutput.BackColor = Color.White
         End If
 
         'Parameter 107 - Bremseneinfallzeit
         If nud_PME_Bremseneinfallzeit.Value <> CDbl(txt_IW_PME_Bremseneinfallzeit.Text) Then
-            Convert_Input_W(nud_PME_Bremseneinfallzeit.Text, 100, ByteHigh, ByteLow)
-            WriteParameterW(107, 0, ByteHigh, ByteLow)
+            Convert_Input_W(nud_PME_Bremseneinfallzeit.Text, 100, strByte_1, strByte_2)
+            WriteParameterW(107, 0, strByte_1, strByte_2)
 
             nud_PME_Bremseneinfallzeit.BackColor = Color.White
         End If
 
         'Parameter 114 - Bremsenlüftzeit
         If nud_PME_Bremsenlueftzeit.Value <> CDbl(txt_IW_PME_Bremsenlueftzeit.Text) Then
-            Convert_Input_W(nud_PME_Bremsenlueftzeit.Text, 100, ByteHigh, ByteLow)
-            WriteParameterW(114, 0, ByteHigh, ByteLow)
+            Convert_Input_W(nud_PME_Bremsenlueftzeit.Text, 100, strByte_1, strByte_2)
+            WriteParameterW(114, 0, strByte_1, strByte_2)
 
             nud_PME_Bremsenlueftzeit.BackColor = Color.White
         End If
@@ -83,8 +83,8 @@ Partial Public Class frm_WelletraTool
         'Parameter 220 - Motor_Parameteridentifikation
         If cbo_PME_Motor_Parameteridentifikation.Text <> txt_IW_PME_Motor_Parameteridentifikation.Text Then
             ' The factor 1 is passed for parameter 220, unlike the other word parameters.
-            Convert_Input_W(cbo_PME_Motor_Parameteridentifikation.SelectedIndex, 1, ByteHigh, ByteLow)
-            WriteParameterW(220, 0, ByteHigh, ByteLow)
+            Convert_Input_W(cbo_PME_Motor_Parameteridentifikation.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(220, 0, strByte_1, strByte_2)
 
             cbo_PME_Motor_Parameteridentifikation.BackColor = Color.White
         End If
@@ -99,20 +99,20 @@ Fehlermeldung:
     Private Sub cbt_CustAdvSett_Send_Special_Parameter_DW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Send_Special_Parameter_DW.Click
         On Error GoTo Fehlermeldung
 
-        Dim ByteHigh As String = ""
-        Dim ByteLow As String = ""
-        Dim WordHigh As String = ""
-        Dim WordLow As String = ""
+        Dim strByte_1 As String = ""
+        Dim strByte_2 As String = ""
+        Dim strByte_3 As String = ""
+        Dim strByte_4 As String = ""
 
         ' If the value equals the last read value, the button does nothing, even if the address
         ' has been changed since that read.
         If nud_PME_Parameter_Wert.Value <> CDbl(txt_IW_Parameter_Wert.Text) Then
             ' CInt rounds a half to the nearest even number. A factor of 2.5 becomes 2, and 3.5
             ' becomes 4.
-            Convert_Input_DW(nud_PME_Parameter_Wert.Text, CInt(nud_PME_Parameter_Faktor.Value), ByteHigh, ByteLow, WordHigh, WordLow)
+            Convert_Input_DW(nud_PME_Parameter_Wert.Text, CInt(nud_PME_Parameter_Faktor.Value), strByte_1, strByte_2, strByte_3, strByte_4)
             ' The parameter number and subindex come directly from the user's NumericUpDown text.
             ' Any address the controls allow can be written.
-            WriteParameterDW(nud_PME_Parameter_Adresse.Text, nud_PME_Parameter_Subadresse.Text, ByteHigh, ByteLow, WordHigh, WordLow)
+            WriteParameterDW(nud_PME_Parameter_Adresse.Text, nud_PME_Parameter_Subadresse.Text, strByte_1, strByte_2, strByte_3, strByte_4)
 
             nud_PME_Parameter_Wert.BackColor = Color.White
 
@@ -127,14 +127,14 @@ Fehlermeldung:
     Private Sub cbt_CustAdvSett_Send_Special_Parameter_W_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Send_Special_Parameter_W.Click
         On Error GoTo Fehlermeldung
 
-        Dim ByteHigh As String = ""
-        Dim ByteLow As String = ""
+        Dim strByte_1 As String = ""
+        Dim strByte_2 As String = ""
 
         ' The word and double-word buttons share the same value, factor and address controls. Only
         ' the width of the write differs.
         If nud_PME_Parameter_Wert.Value <> CDbl(txt_IW_Parameter_Wert.Text) Then
-            Convert_Input_W(nud_PME_Parameter_Wert.Text, CInt(nud_PME_Parameter_Faktor.Value), ByteHigh, ByteLow)
-            WriteParameterW(nud_PME_Parameter_Adresse.Text, nud_PME_Parameter_Subadresse.Text, ByteHigh, ByteLow)
+            Convert_Input_W(nud_PME_Parameter_Wert.Text, CInt(nud_PME_Parameter_Faktor.Value), strByte_1, strByte_2)
+            WriteParameterW(nud_PME_Parameter_Adresse.Text, nud_PME_Parameter_Subadresse.Text, strByte_1, strByte_2)
 
             nud_PME_Parameter_Wert.BackColor = Color.White
         End If

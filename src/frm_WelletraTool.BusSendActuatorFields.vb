@@ -12,117 +12,115 @@ Partial Public Class frm_WelletraTool
     Private Sub cbt_BusPara_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_BusPara_Send.Click
         'bustelegramme umrechnen und senden.
         On Error GoTo weiter
-        Dim ind As String = ""
-        Dim sind As String = ""
-        Dim wert As String = ""
-        Dim typ As String = ""
+        Dim strByte_1 As String = ""
+        Dim strByte_2 As String = ""
 
         'hier die busbefehle ausgeben
         If Type_of_FC = 2 Or Type_of_FC = 5 Then
-            Convert_Input_W(cb_BusSetPoint_1.SelectedIndex, 1, ind, sind)
-            WriteParameterW(546, 0, ind, sind)
+            Convert_Input_W(cb_BusSetPoint_1.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(546, 0, strByte_1, strByte_2)
 
             ' The colour is reset only after the write returns, so a box whose write raised an
             ' error keeps its colour.
             cb_BusSetPoint_1.BackColor = Color.White
 
-            ' This reuses the ind and sind from the write to 546 above, so 613 subindex 26
+            ' This reuses the byte strings from the write to 546 above, so 613 subindex 26
             ' receives the same setpoint 1 values. Subindexes 27 and 28 follow setpoints 2 and 3
             ' the same way.
-            WriteParameterW(613, 26, ind, sind)
+            WriteParameterW(613, 26, strByte_1, strByte_2)
         End If
 
         ' With Type_of_FC 2, setpoints 2 and 3 go to subindexes 4 and 8 of 546. With type 5 they
         ' go to subindex 0 of 547 and 548 instead. Any other type skips all setpoint and
         ' actual-value writes.
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, ind, sind)
-            WriteParameterW(546, 4, ind, sind)
+            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(546, 4, strByte_1, strByte_2)
 
             cb_BusSetPoint_2.BackColor = Color.White
 
-            WriteParameterW(613, 27, ind, sind)
+            WriteParameterW(613, 27, strByte_1, strByte_2)
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, ind, sind)
-            WriteParameterW(547, 0, ind, sind)
+            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(547, 0, strByte_1, strByte_2)
 
             cb_BusSetPoint_2.BackColor = Color.White
 
-            WriteParameterW(613, 27, ind, sind)
+            WriteParameterW(613, 27, strByte_1, strByte_2)
         End If
 
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, ind, sind)
-            WriteParameterW(546, 8, ind, sind)
+            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(546, 8, strByte_1, strByte_2)
 
             cb_BusSetPoint_3.BackColor = Color.White
 
-            WriteParameterW(613, 28, ind, sind)
+            WriteParameterW(613, 28, strByte_1, strByte_2)
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, ind, sind)
-            WriteParameterW(548, 0, ind, sind)
+            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(548, 0, strByte_1, strByte_2)
 
             cb_BusSetPoint_3.BackColor = Color.White
 
-            WriteParameterW(613, 28, ind, sind)
+            WriteParameterW(613, 28, strByte_1, strByte_2)
         End If
 
         ' Actual value 1 goes to 543 subindex 0 for both types. Values 2 and 3 go to 543
         ' subindexes 4 and 8 for type 2, and to 544 and 545 subindex 0 for type 5.
         If Type_of_FC = 2 Or Type_of_FC = 5 Then
-            Convert_Input_W(cb_Actual_Bus_Value1.SelectedIndex, 1, ind, sind)
-            WriteParameterW(543, 0, ind, sind)
+            Convert_Input_W(cb_Actual_Bus_Value1.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(543, 0, strByte_1, strByte_2)
 
             cb_Actual_Bus_Value1.BackColor = Color.White
         End If
 
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, ind, sind)
-            WriteParameterW(543, 4, ind, sind)
+            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(543, 4, strByte_1, strByte_2)
 
             cb_Actual_Bus_Value2.BackColor = Color.White
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, ind, sind)
-            WriteParameterW(544, 0, ind, sind)
+            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(544, 0, strByte_1, strByte_2)
 
             cb_Actual_Bus_Value2.BackColor = Color.White
         End If
 
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, ind, sind)
-            WriteParameterW(543, 8, ind, sind)
+            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(543, 8, strByte_1, strByte_2)
 
             cb_Actual_Bus_Value3.BackColor = Color.White
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, ind, sind)
-            WriteParameterW(545, 0, ind, sind)
+            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, strByte_1, strByte_2)
+            WriteParameterW(545, 0, strByte_1, strByte_2)
 
             cb_Actual_Bus_Value3.BackColor = Color.White
         End If
 
         ' The status-word functions and the control-word source are sent for every Type_of_FC,
         ' including types other than 2 and 5.
-        Convert_Input_W(cb_Function_Statusword_Bit10.SelectedIndex, 1, ind, sind)
-        WriteParameterW(481, 8, ind, sind)
+        Convert_Input_W(cb_Function_Statusword_Bit10.SelectedIndex, 1, strByte_1, strByte_2)
+        WriteParameterW(481, 8, strByte_1, strByte_2)
         cb_Function_Statusword_Bit10.BackColor = Color.White
-        Convert_Input_W(cb_Function_Statusword_Bit13.SelectedIndex, 1, ind, sind)
-        WriteParameterW(481, 9, ind, sind)
+        Convert_Input_W(cb_Function_Statusword_Bit13.SelectedIndex, 1, strByte_1, strByte_2)
+        WriteParameterW(481, 9, strByte_1, strByte_2)
         cb_Function_Statusword_Bit13.BackColor = Color.White
 
-        Convert_Input_W(cb_Source_Controlword.SelectedIndex, 1, ind, sind)
-        WriteParameterW(509, 0, ind, sind)
+        Convert_Input_W(cb_Source_Controlword.SelectedIndex, 1, strByte_1, strByte_2)
+        WriteParameterW(509, 0, strByte_1, strByte_2)
         cb_Source_Controlword.BackColor = Color.White
 
-        ' Subindex 52 of 613 gets the ind and sind just used for the control-word source.
-        WriteParameterW(613, 52, ind, sind)
+        ' Subindex 52 of 613 gets the byte strings just used for the control-word source.
+        WriteParameterW(613, 52, strByte_1, strByte_2)
 
         ' The decision below uses whatever index cb_IW_Source_Controlword holds after this call,
         ' not cb_Source_Controlword, so the write of 509 above has to come first. If the index
@@ -141,8 +139,8 @@ Partial Public Class frm_WelletraTool
         End If
 
         ' Send the parmeter
-        Convert_Input_W(nud_ParA_SpeicherMode_BP.Text, 1, ind, sind)
-        WriteParameterW(560, 0, ind, sind)
+        Convert_Input_W(nud_ParA_SpeicherMode_BP.Text, 1, strByte_1, strByte_2)
+        WriteParameterW(560, 0, strByte_1, strByte_2)
         nud_ParA_SpeicherMode_BP.BackColor = Color.White
         Exit Sub
 weiter:

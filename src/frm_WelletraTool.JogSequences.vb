@@ -366,12 +366,12 @@ Partial Public Class frm_WelletraTool
     ''' it.
     ''' </summary>
     Private Sub WriteParameterW(ByVal Parameter As Integer, ByVal Subindex As Integer, ByVal Value As Integer)
-        Dim Value_Name As String = Nothing
-        Dim description As String = Nothing
+        Dim strByte_1 As String = Nothing
+        Dim strByte_2 As String = Nothing
 
-        Convert_Input_W(Value.ToString, 1, Value_Name, description)
+        Convert_Input_W(Value.ToString, 1, strByte_1, strByte_2)
 
-        WriteParameterW(Parameter, Subindex, Value_Name, description)
+        WriteParameterW(Parameter, Subindex, strByte_1, strByte_2)
 
     End Sub
     ''' <summary>
@@ -379,14 +379,14 @@ Partial Public Class frm_WelletraTool
     ''' values out of range throw OverflowException.
     ''' </summary>
     Private Sub WriteParameterDW(ByVal Parameter As Integer, ByVal Subindex As Integer, ByVal Value As Integer)
-        Dim Value_Name As String = Nothing
-        Dim description As String = Nothing
-        Dim text_first As String = Nothing
-        Dim text_second As String = Nothing
+        Dim strByte_1 As String = Nothing
+        Dim strByte_2 As String = Nothing
+        Dim strByte_3 As String = Nothing
+        Dim strByte_4 As String = Nothing
 
-        Convert_Input_DW(Value, 1, Value_Name, description, text_first, text_second)
+        Convert_Input_DW(Value, 1, strByte_1, strByte_2, strByte_3, strByte_4)
 
-        WriteParameterDW(Parameter, Subindex, Value_Name, description, text_first, text_second)
+        WriteParameterDW(Parameter, Subindex, strByte_1, strByte_2, strByte_3, strByte_4)
 
     End Sub
 

@@ -587,10 +587,10 @@ Partial Public Class frm_WelletraTool
 
      Private Sub CB_Bigger_Range_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Bigger_Range.CheckedChanged
 
-        Dim temp_max_pos_a As String = ""
-        Dim temp_max_pos_b As String = ""
-        Dim temp_max_pos_c As String = ""
-        Dim temp_max_pos_d As String = ""
+        Dim strByte_1 As String = ""
+        Dim strByte_2 As String = ""
+        Dim strByte_3 As String = ""
+        Dim strByte_4 As String = ""
         Dim current_pos As Double
 
 
@@ -627,8 +627,8 @@ Partial Public Class frm_WelletraTool
                 '*------------------------------------------------------------------------------*
                 WriteParameterW(613, 43, 0, "62")
 
-                Call Convert_Input_DW(temp_min_pos_string, 1000, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
-                WriteParameterDW(616, 0, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
+                Call Convert_Input_DW(temp_min_pos_string, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
+                WriteParameterDW(616, 0, strByte_1, strByte_2, strByte_3, strByte_4)
 
                 WriteParameterW(560, 0, 0, 1)
 
@@ -657,8 +657,8 @@ Partial Public Class frm_WelletraTool
 
                 WriteParameterW(613, 43, 0, "63")
 
-                Call Convert_Input_DW(temp_max_pos_string, 1000, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
-                WriteParameterDW(615, 0, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
+                Call Convert_Input_DW(temp_max_pos_string, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
+                WriteParameterDW(615, 0, strByte_1, strByte_2, strByte_3, strByte_4)
                 WriteParameterW(560, 0, 0, 1)
 
                 tb_speed_slow.Text = "2"
@@ -680,13 +680,13 @@ Partial Public Class frm_WelletraTool
             '* Set reference position (min, max)                                            *
             '*------------------------------------------------------------------------------* 
             temp_min_pos_string = CStr(Save_txt_IW_Para_min_pos)
-            Call Convert_Input_DW(temp_min_pos_string, 1000, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
-            WriteParameterDW(616, 0, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
+            Call Convert_Input_DW(temp_min_pos_string, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(616, 0, strByte_1, strByte_2, strByte_3, strByte_4)
 
 
             temp_max_pos_string = CStr(Save_txt_IW_Para_max_pos)
-            Call Convert_Input_DW(temp_max_pos_string, 1000, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
-            WriteParameterDW(615, 0, temp_max_pos_a, temp_max_pos_b, temp_max_pos_c, temp_max_pos_d)
+            Call Convert_Input_DW(temp_max_pos_string, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(615, 0, strByte_1, strByte_2, strByte_3, strByte_4)
 
             '*------------------------------------------------------------------------------*
             '* Set PosMode 0                                                                *
