@@ -46,10 +46,10 @@ Err_Handler:
         If Type_of_FC = 5 Then
             ' 32 and 5 are scaled by 1. 32 becomes hex 20, sent as "0" and "20".
             Convert_Input_W("32", 1, strByte_1, strByte_2)
-            WriteParameterW(&H203, 0, strByte_1, strByte_2)
+            WriteParameterW(515, 0, strByte_1, strByte_2)
 
             Convert_Input_W("5", 1, strByte_1, strByte_2)
-            WriteParameterW(&H202, 0, strByte_1, strByte_2)
+            WriteParameterW(514, 0, strByte_1, strByte_2)
         End If
 
         ' Elektronisches Übersetzen, nur bei OE2 '
@@ -62,7 +62,7 @@ Err_Handler:
             Convert_Input_DW(2, 1, strByte_1, strByte_2, strByte_3, strByte_4)
             ' This writes the same sub-index 25 as the gear-spread block below. When both boxes
             ' are checked, 5 is the last value sent.
-            WriteParameterDW(&H265, 25, strByte_1, strByte_2, strByte_3, strByte_4)      ' Type of Motion
+            WriteParameterDW(613, 25, strByte_1, strByte_2, strByte_3, strByte_4)      ' Type of Motion
         End If
 
 
@@ -73,7 +73,7 @@ Err_Handler:
             cb_FC_535E.Checked = False
             cb_FC_535E.Checked = True
             Convert_Input_DW(5, 1, strByte_1, strByte_2, strByte_3, strByte_4)
-            WriteParameterDW(&H265, 25, strByte_1, strByte_2, strByte_3, strByte_4)      ' Getreibespreizung
+            WriteParameterDW(613, 25, strByte_1, strByte_2, strByte_3, strByte_4)      ' Getreibespreizung
         End If
 
         ' Error   03.02.2017
@@ -83,14 +83,14 @@ Err_Handler:
         If nud_ParA_min_Pos.Value <> txt_IW_ParA_min_Pos.Text Then
             ' Positions use factor 1000, the same as the offset fields below.
             Convert_Input_DW(nud_ParA_min_Pos.Text, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
-            WriteParameterDW(&H268, 0, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(616, 0, strByte_1, strByte_2, strByte_3, strByte_4)
             nud_ParA_min_Pos.BackColor = Color.White
         End If
 
         ' offset + position 13.06.2017
         if nud_off_abs_min_pos.Value <> txt_IW_ParA_min_Pos_Offset.Text Then
             Convert_Input_DW(nud_off_abs_min_pos.Text, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
-            WriteParameterDW(&H265, 55, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(613, 55, strByte_1, strByte_2, strByte_3, strByte_4)
             nud_off_abs_min_pos.BackColor = Color.White
         End If
              '**************************************************************************
@@ -98,14 +98,14 @@ Err_Handler:
             '***************************************************************************
         If nud_ParA_max_Pos.Value <> txt_IW_ParA_max_Pos.Text Then
             Convert_Input_DW(nud_ParA_max_Pos.Value, 1000, strByte_1, strByte_2, strByte_3, strByte_4)'return sign = ,
-            WriteParameterDW(&H267, 0, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(615, 0, strByte_1, strByte_2, strByte_3, strByte_4)
             nud_ParA_max_Pos.BackColor = Color.White
         End If
         
           ' offset + position 13.06.2017
         if nud_off_abs_max_pos.Value <> txt_IW_ParA_max_Pos_Offset.Text Then
             Convert_Input_DW(nud_off_abs_max_pos.Text, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
-            WriteParameterDW(&H265, 56, strByte_1, strByte_2, strByte_3, strByte_4)
+            WriteParameterDW(613, 56, strByte_1, strByte_2, strByte_3, strByte_4)
             nud_off_abs_max_pos.BackColor = Color.White
         End If
 
@@ -114,7 +114,7 @@ Err_Handler:
         ' Minimum Frequency
         If nud_ParA_min_Frequenz.Value <> txt_IW_ParA_min_Frequenz.Text Then
             Convert_Input_W(nud_ParA_min_Frequenz.Value, 10, strByte_1, strByte_2)
-            WriteParameterW(&H68, 0, strByte_1, strByte_2)
+            WriteParameterW(104, 0, strByte_1, strByte_2)
             nud_ParA_min_Frequenz.BackColor = Color.White
         End If
 
@@ -128,14 +128,14 @@ Err_Handler:
         Convert_Input_W(nud_ParA_max_Frequenz.Text, 10, strByte_1, strByte_2)
         ' Maximum frequency is always sent, even when unchanged. As a word it uses factor 10, so
         ' 50 becomes 500, which is hex 1F4.
-        WriteParameterW(&H69, 0, strByte_1, strByte_2)
+        WriteParameterW(105, 0, strByte_1, strByte_2)
    
         ' Variable der maximalen Frequency belegen
         '**************************************************************************
         WELLETRA_MAX_Frequency = nud_ParA_max_Frequenz.Value
         ' The same maximum is also sent as a double word with factor 10000, so 50 becomes 500000.
         Convert_Input_DW(nud_ParA_max_Frequenz.Text, 10000, strByte_1, strByte_2, strByte_3, strByte_4)
-        WriteParameterDW(&H265, &H17, strByte_1, strByte_2, strByte_3, strByte_4)
+        WriteParameterDW(613, 23, strByte_1, strByte_2, strByte_3, strByte_4)
    
         nud_ParA_max_Frequenz.BackColor = Color.White
 
@@ -143,50 +143,50 @@ Err_Handler:
      Convert_Input_W(nud_ParA_Drehmoment.Text, 1, strByte_1, strByte_2)
         ' Maximum torque is always sent, even when unchanged. The word uses factor 1, and the
         ' double word below uses factor 1000.
-        WriteParameterW(&H70, 0, strByte_1, strByte_2)
+        WriteParameterW(112, 0, strByte_1, strByte_2)
     
         ' Variable der maximalen Torque belegen
         '**************************************************************************
         WELLETRA_MAX_Torque = nud_ParA_Drehmoment.Value
         Convert_Input_DW(nud_ParA_Drehmoment.Text, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
-        WriteParameterDW(&H265, &H18, strByte_1, strByte_2, strByte_3, strByte_4)
+        WriteParameterDW(613, 24, strByte_1, strByte_2, strByte_3, strByte_4)
         nud_ParA_Drehmoment.BackColor = Color.White
 
         ' Motor Data
         '**************************************************************************
         If nud_ParA_M_Nennfrequenz.Value <> txt_IW_ParA_M_Nennfrequenz.Text Then
             Convert_Input_W(nud_ParA_M_Nennfrequenz.Text, 10, strByte_1, strByte_2)
-            WriteParameterW(&HC9, 0, strByte_1, strByte_2)
+            WriteParameterW(201, 0, strByte_1, strByte_2)
             nud_ParA_M_Nennfrequenz.BackColor = Color.White
         End If
 
         If nud_ParA_M_Nenndrehzahl.Value <> txt_IW_ParA_M_Nenndrehzahl.Text Then
             Convert_Input_W(nud_ParA_M_Nenndrehzahl.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&HCA, 0, strByte_1, strByte_2)
+            WriteParameterW(202, 0, strByte_1, strByte_2)
             nud_ParA_M_Nenndrehzahl.BackColor = Color.White
         End If
 
         If nud_ParA_M_Nennstrom.Value <> txt_IW_ParA_M_Nennstrom.Text Then
             Convert_Input_W(nud_ParA_M_Nennstrom.Text, 10, strByte_1, strByte_2)
-            WriteParameterW(&HCB, 0, strByte_1, strByte_2)
+            WriteParameterW(203, 0, strByte_1, strByte_2)
             nud_ParA_M_Nennstrom.BackColor = Color.White
         End If
 
         If nud_ParA_M_Nennspannung.Value <> txt_IW_ParA_M_Nennspannung.Text Then
             Convert_Input_W(nud_ParA_M_Nennspannung.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&HCC, 0, strByte_1, strByte_2)
+            WriteParameterW(204, 0, strByte_1, strByte_2)
             nud_ParA_M_Nennspannung.BackColor = Color.White
         End If
 
         If nud_ParA_M_Nennleistung.Value <> txt_IW_ParA_M_Nennleistung.Text Then
             Convert_Input_W(nud_ParA_M_Nennleistung.Text, 100, strByte_1, strByte_2)
-            WriteParameterW(&HCD, 0, strByte_1, strByte_2)
+            WriteParameterW(205, 0, strByte_1, strByte_2)
             nud_ParA_M_Nennleistung.BackColor = Color.White
         End If
 
         If nud_ParA_M_cos_phi.Value <> txt_IW_ParA_M_cos_phi.Text Then
             Convert_Input_W(nud_ParA_M_cos_phi.Text, 100, strByte_1, strByte_2)
-            WriteParameterW(&HCE, 0, strByte_1, strByte_2)
+            WriteParameterW(206, 0, strByte_1, strByte_2)
             nud_ParA_M_cos_phi.BackColor = Color.White
         End If
 
@@ -195,37 +195,37 @@ Err_Handler:
             ' The position of the selected entry is sent, not its text. Reordering the combo
             ' entries changes the value written.
             Convert_Input_W(cbo_ParA_M_Motorschaltung.SelectedIndex, 1, strByte_1, strByte_2)
-            WriteParameterW(&HCF, 0, strByte_1, strByte_2)
+            WriteParameterW(207, 0, strByte_1, strByte_2)
             cbo_ParA_M_Motorschaltung.BackColor = Color.White
         End If
 
         If nud_ParA_M_Stator_Widerstand.Value <> txt_IW_ParA_M_Stator_Widerstand.Text Then
             Convert_Input_W(nud_ParA_M_Stator_Widerstand.Text, 100, strByte_1, strByte_2)
-            WriteParameterW(&HD0, 0, strByte_1, strByte_2)
+            WriteParameterW(208, 0, strByte_1, strByte_2)
             nud_ParA_M_Stator_Widerstand.BackColor = Color.White
         End If
 
         If nud_ParA_G_Uebersetzung.Value <> txt_IW_ParA_G_Uebersetzung.Text Then
             Convert_Input_W(nud_ParA_G_Uebersetzung.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H25F, 2, strByte_1, strByte_2)
+            WriteParameterW(607, 2, strByte_1, strByte_2)
             nud_ParA_G_Uebersetzung.BackColor = Color.White
         End If
 
         If nud_ParA_G_Untersetzung.Value <> txt_IW_ParA_G_Untersetzung.Text Then
             Convert_Input_W(nud_ParA_G_Untersetzung.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H260, 2, strByte_1, strByte_2)
+            WriteParameterW(608, 2, strByte_1, strByte_2)
             nud_ParA_G_Untersetzung.BackColor = Color.White
         End If
 
         If nud_ParA_Geber_Motor_Uebersetzung.Value <> txt_IW_ParA_Geber_Motor_Uebersetzung.Text Then
             Convert_Input_W(nud_ParA_Geber_Motor_Uebersetzung.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H25F, 1, strByte_1, strByte_2)
+            WriteParameterW(607, 1, strByte_1, strByte_2)
             nud_ParA_Geber_Motor_Uebersetzung.BackColor = Color.White
         End If
 
         If nud_ParA_Geber_Motor_Untersetzung.Value <> txt_IW_ParA_Geber_Motor_Untersetzung.Text Then
             Convert_Input_W(nud_ParA_Geber_Motor_Untersetzung.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H260, 1, strByte_1, strByte_2)
+            WriteParameterW(608, 1, strByte_1, strByte_2)
             nud_ParA_Geber_Motor_Untersetzung.BackColor = Color.White
         End If
 
@@ -233,14 +233,14 @@ Err_Handler:
             ' Unlike the other combo boxes, this sends the displayed text, so that text must be
             ' numeric.
             Convert_Input_W(cbo_ParA_Rotation_A_B.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H12D, 0, strByte_1, strByte_2)
+            WriteParameterW(301, 0, strByte_1, strByte_2)
             cbo_ParA_Rotation_A_B.BackColor = Color.White
         End If
 
           '03.02.2017
         If cbo_ParA_Motor_Parameteridentifikation.Text <> txt_IW_ParA_Motor_Parameteridentifikation.Text Then
             Convert_Input_W(cbo_ParA_Motor_Parameteridentifikation.SelectedIndex, 1, strByte_1, strByte_2)
-            WriteParameterW(&HDC, 0, strByte_1, strByte_2)
+            WriteParameterW(220, 0, strByte_1, strByte_2)
             cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.White
         End If
 
@@ -248,7 +248,7 @@ Err_Handler:
          '03.02.2017
         If cbo_ParA_Motor_Parameteridentifikation.Text <> txt_IW_ParA_Motor_Parameteridentifikation.Text Then
             Convert_Input_W(cbo_ParA_Motor_Parameteridentifikation.SelectedIndex, 1, strByte_1, strByte_2)
-            WriteParameterW(&HDC, 0, strByte_1, strByte_2)
+            WriteParameterW(220, 0, strByte_1, strByte_2)
             cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.White
         End If
 
@@ -257,19 +257,19 @@ Err_Handler:
         '*****************************
         If nud_ParA_Bremsenwiderstand_Chopper.Value <> txt_IW_ParA_Bremsenwiderstand_Chopper.Text Then
             Convert_Input_W(nud_ParA_Bremsenwiderstand_Chopper.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H22B, 0, strByte_1, strByte_2)
+            WriteParameterW(555, 0, strByte_1, strByte_2)
             nud_ParA_Bremsenwiderstand_Chopper.BackColor = Color.White
         End If
 
         If nud_ParA_Bremsenwiderstand_Wert.Value <> txt_IW_ParA_Bremsenwiderstand_Wert.Text Then
             Convert_Input_W(nud_ParA_Bremsenwiderstand_Wert.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H22C, 0, strByte_1, strByte_2)
+            WriteParameterW(556, 0, strByte_1, strByte_2)
             nud_ParA_Bremsenwiderstand_Wert.BackColor = Color.White
         End If
 
         If nud_ParA_Bremsenwiderstand_Leistung.Value <> txt_IW_ParA_Bremsenwiderstand_Leistung.Text Then
             Convert_Input_W(nud_ParA_Bremsenwiderstand_Leistung.Text, 100, strByte_1, strByte_2)
-            WriteParameterW(&H22D, 0, strByte_1, strByte_2)
+            WriteParameterW(557, 0, strByte_1, strByte_2)
             nud_ParA_Bremsenwiderstand_Leistung.BackColor = Color.White
         End If
 
@@ -277,7 +277,7 @@ Err_Handler:
         '*****************************
         If nud_ParA_SpeicherMode.Value <> txt_IW_ParA_SpeicherMode.Text Then
             Convert_Input_W(nud_ParA_SpeicherMode.Text, 1, strByte_1, strByte_2)
-            WriteParameterW(&H230, 0, strByte_1, strByte_2)
+            WriteParameterW(560, 0, strByte_1, strByte_2)
             nud_ParA_SpeicherMode.BackColor = Color.White
         End If
 
@@ -286,7 +286,7 @@ Err_Handler:
         Convert_Input_DW(option_value, 1000, strByte_1, strByte_2, strByte_3, strByte_4)
         ' The option value is written before the option packets, so it reaches the device ahead of
         ' them.
-        WriteParameterDW(&H265, 54, strByte_1, strByte_2, strByte_3, strByte_4)
+        WriteParameterDW(613, 54, strByte_1, strByte_2, strByte_3, strByte_4)
 
         ' Reruns the handlers of the option checkboxes, so the options are sent after the
         ' parameters.
