@@ -163,7 +163,7 @@ Partial Public Class frm_WelletraTool
                 sw.WriteLine("HC@" + CStr(S_HC))
 
             Finally
-                If Not sw Is Nothing Then DirectCast(sw, System.IDisposable).Dispose()
+                If Not sw Is Nothing Then sw.Dispose()
             End Try
             
         End If

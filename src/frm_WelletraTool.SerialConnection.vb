@@ -303,8 +303,7 @@ dc:
                     Telegrammview_Write_Serial(14) = SetPointByte_2
                     Telegrammview_Write_Serial(15) = TelegramCheckByte
 
-                    Dim Telegramview_Write() As Byte = Telegrammview_Write_Serial
-                    sp_ComConnection.Write(Telegramview_Write, 0, 16)
+                    sp_ComConnection.Write(Telegrammview_Write_Serial, 0, 16)
                     ' This waits for a full 16-byte reply by counting changes of the
                     ' wall-clock second, so a limit of 5 ends after 4 to 5 seconds. The loop
                     ' busy-waits on the calling thread.
@@ -453,12 +452,10 @@ dc:
                 Telegrammview_Write_Serial(14) = SetPointByte_2
                 Telegrammview_Write_Serial(15) = TelegramCheckByte
 
-                Dim Telegramview_Write() As Byte = Telegrammview_Write_Serial
-
                 ' While transfer is disabled the loop does not run, so nothing is sent and the
                 ' check below reports the write as not ok.
                 If data_transfer_disabeled = False Then
-                    sp_ComConnection.Write(Telegramview_Write, 0, 16)
+                    sp_ComConnection.Write(Telegrammview_Write_Serial, 0, 16)
 
                     While ((sp_ComConnection.IsOpen And sp_ComConnection.BytesToRead < 16) And (secondcount < Serial_Time_Out_Time))
                         secondafter = Second(TimeOfDay)
@@ -595,10 +592,8 @@ dc:
                 Telegrammview_Write_Serial(12) = SetPointByte_2
                 Telegrammview_Write_Serial(13) = TelegramCheckByte
 
-                Dim Telegramview_Write() As Byte = Telegrammview_Write_Serial
-
                 If data_transfer_disabeled = False Then
-                    sp_ComConnection.Write(Telegramview_Write, 0, 14)
+                    sp_ComConnection.Write(Telegrammview_Write_Serial, 0, 14)
 
                     While ((sp_ComConnection.IsOpen And sp_ComConnection.BytesToRead < 14) And (secondcount < Serial_Time_Out_Time))
                         secondafter = Second(TimeOfDay)
@@ -704,8 +699,6 @@ dc:
     ''' The preset move always uses the left direction bits and the slow speed.
     ''' </summary>
     Private Sub JoggingButton_Preset_Position_MouseDown(sender As Object, e As EventArgs) Handles bt_jog.MouseDown
-        Dim theButton As Button = CType(sender, Button)
-
         PrepareToJogToPresetPos()
 
         If jog_mode_looked = False Then

@@ -16,10 +16,8 @@ Partial Public Class frm_WelletraTool
     ''' shown. Finally it recolours every setpoint field against its read-back value.
     ''' </summary>
     Private Sub tab_Main_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tab_Main.SelectedIndexChanged
-        Const cFALSE As Boolean = False
 
-
-        Dim tab_access As Boolean = cFALSE
+        Dim tab_access As Boolean = False
 
 
         ' ###########################################################################
@@ -53,7 +51,7 @@ Partial Public Class frm_WelletraTool
         If tab_access = True Then
             ' The tab control stays hidden while the message box is up and the selection is reset.
             ' This keeps the blocked tab's contents from showing behind the dialog.
-            tab_Main.Visible = cFALSE
+            tab_Main.Visible = False
             MessageBox.Show("Unable to load this tab." + vbCr + vbLf + "You have insufficient access privileges." + vbCr + vbLf + "Please enter the correct password", "Tab Access Error")
             ' Setting SelectedIndex to 0 raises this event again, so the nested call updates the
             ' tab flags and highlighting for tab 0 before this call continues. When this call
@@ -79,7 +77,7 @@ Partial Public Class frm_WelletraTool
             tab_Com_Config_activ = True
         Else
 
-            tab_Com_Config_activ = cFALSE
+            tab_Com_Config_activ = False
         End If
 
         If tab_Main.SelectedIndex = 1 Then
@@ -98,7 +96,7 @@ Partial Public Class frm_WelletraTool
             End If
 
         Else
-            tab_Customer_Settings_activ = cFALSE
+            tab_Customer_Settings_activ = False
         End If
 
 
@@ -107,7 +105,7 @@ Partial Public Class frm_WelletraTool
             tab_Customer_Advance_Config_activ = True
 
         Else
-            tab_Customer_Advance_Config_activ = cFALSE
+            tab_Customer_Advance_Config_activ = False
         End If
 
         ' When bus control is checked, the bus tab sits at index 3, so Errors, Help and the
@@ -121,26 +119,26 @@ Partial Public Class frm_WelletraTool
                 EM_No_Bus_Module_Show_only_one_time = 0
 
             Else
-                tab_BusSettings_activ = cFALSE
+                tab_BusSettings_activ = False
             End If
 
             If tab_Main.SelectedIndex = 4 Then
                 tab_Errors_activ = True
 
             Else
-                tab_Errors_activ = cFALSE
+                tab_Errors_activ = False
             End If
             If tab_Main.SelectedIndex = 5 Then
                 tab_Help_activ = True
 
             Else
-                tab_Help_activ = cFALSE
+                tab_Help_activ = False
             End If
             If tab_Main.SelectedIndex = 6 Then
                 tab_Welletra_Settings_activ = True
 
             Else
-                tab_Welletra_Settings_activ = cFALSE
+                tab_Welletra_Settings_activ = False
             End If
 
         Else
@@ -148,19 +146,19 @@ Partial Public Class frm_WelletraTool
                 tab_Errors_activ = True
 
             Else
-                tab_Errors_activ = cFALSE
+                tab_Errors_activ = False
             End If
             If tab_Main.SelectedIndex = 4 Then
                 tab_Help_activ = True
 
             Else
-                tab_Help_activ = cFALSE
+                tab_Help_activ = False
             End If
             If tab_Main.SelectedIndex = 5 Then
                 tab_Welletra_Settings_activ = True
 
             Else
-                tab_Welletra_Settings_activ = cFALSE
+                tab_Welletra_Settings_activ = False
             End If
         End If
 
@@ -411,10 +409,10 @@ Partial Public Class frm_WelletraTool
         ' Motorübersetzung Faktor
         '----------------------------
         If cb_encoder_on_motor_shaft.Checked = True Then
-            txt_IW_ParA_Geber_Motor_Uebersetzung.Visible = cFALSE
-            nud_ParA_Geber_Motor_Uebersetzung.Visible = cFALSE
-            txt_IW_ParA_Geber_Motor_Untersetzung.Visible = cFALSE
-            nud_ParA_Geber_Motor_Untersetzung.Visible = cFALSE
+            txt_IW_ParA_Geber_Motor_Uebersetzung.Visible = False
+            nud_ParA_Geber_Motor_Uebersetzung.Visible = False
+            txt_IW_ParA_Geber_Motor_Untersetzung.Visible = False
+            nud_ParA_Geber_Motor_Untersetzung.Visible = False
         Else
             txt_IW_ParA_Geber_Motor_Uebersetzung.Visible = True
             nud_ParA_Geber_Motor_Uebersetzung.Visible = True
