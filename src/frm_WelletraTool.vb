@@ -12,17 +12,11 @@ Partial Public Class frm_WelletraTool
     ''' </summary>
     Public LeseFehler As Integer
 
-    ' 1.16
-
-    ' 1.56
-
     ''' <summary>
     ''' Typed as System.Array, so its elements come back as Object and indexing is resolved late or
     ''' goes through GetValue. It is Nothing until a list is assigned.
     ''' </summary>
     Dim myPort As Array 'Liste aller freien Ports
-
-    '2.28
 
     'Ein/Ausgabedaten
 
