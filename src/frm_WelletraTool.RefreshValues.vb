@@ -187,11 +187,11 @@ Partial Public Class frm_WelletraTool
             ReadParameterDW(114, 0, 100, txt_IW_PME_Bremsenlueftzeit.Text)
             ReadParameterDW(208, 0, 100, txt_IW_PME_m_Stator_Widerstand.Text)
 
-            Dim tmp_unit As Double
-            ReadParameterDW(220, 0, 1, tmp_unit)
+            Dim tmp_index As Double
+            ReadParameterDW(220, 0, 1, tmp_index)
             ' The value read is used as an index into the combo items, so it must be within range;
             ' otherwise the error handler ends this tick.
-            txt_IW_PME_Motor_Parameteridentifikation.Text = cbo_PME_Motor_Parameteridentifikation.Items(tmp_unit).ToString
+            txt_IW_PME_Motor_Parameteridentifikation.Text = cbo_PME_Motor_Parameteridentifikation.Items(tmp_index).ToString
 
             ' Reads whichever parameter, subindex and factor the user set in the spinners, on
             ' every tick while this tab is active.
@@ -896,10 +896,10 @@ Partial Public Class frm_WelletraTool
             ReadParameterDW(205, 0, 100, txt_IW_ParA_M_Nennleistung.Text)
             ReadParameterDW(206, 0, 100, txt_IW_ParA_M_cos_phi.Text)
 
-            Dim tmp_unit As Double
-            ReadParameterDW(207, 0, 1, tmp_unit)
+            Dim tmp_index As Double
+            ReadParameterDW(207, 0, 1, tmp_index)
             ' Same index rule as the motor identification lookup.
-            txt_IW_ParA_M_Motorschaltung.Text = cbo_ParA_M_Motorschaltung.Items(tmp_unit).ToString
+            txt_IW_ParA_M_Motorschaltung.Text = cbo_ParA_M_Motorschaltung.Items(tmp_index).ToString
 
             ReadParameterDW(208, 0, 100, txt_IW_ParA_M_Stator_Widerstand.Text)
             ReadParameterDW(607, 2, 1, txt_IW_ParA_G_Uebersetzung.Text)
@@ -908,8 +908,8 @@ Partial Public Class frm_WelletraTool
             ReadParameterDW(607, 1, 1, txt_IW_ParA_Geber_Motor_Uebersetzung.Text)
             ReadParameterDW(608, 1, 1, txt_IW_ParA_Geber_Motor_Untersetzung.Text)
 
-            ReadParameterDW(220, 0, 1, tmp_unit)
-            txt_IW_ParA_Motor_Parameteridentifikation.Text = cbo_ParA_Motor_Parameteridentifikation.Items(tmp_unit).ToString
+            ReadParameterDW(220, 0, 1, tmp_index)
+            txt_IW_ParA_Motor_Parameteridentifikation.Text = cbo_ParA_Motor_Parameteridentifikation.Items(tmp_index).ToString
 
             ReadParameterDW(560, 0, 1, txt_IW_ParA_SpeicherMode.Text)
 

@@ -277,21 +277,21 @@ Partial Public Class frm_WelletraTool
                     read_pos_a = a_split(4)
 
                     If tab_Main.Controls.ContainsKey(read_tp) = True AndAlso (tab_Main.Controls.Item(read_tp).Controls.ContainsKey(read_name_e) Or read_name_e = "") Then
-                        Dim dummy1 As Control
+                        Dim parent_control As Control
 
-                        dummy1 = tab_Main.Controls.Item(read_tp)
+                        parent_control = tab_Main.Controls.Item(read_tp)
 
                         '*------------------------------------------------------------------------------*
                         '* Writing element into the GroupBox (e)                                        *
                         '*------------------------------------------------------------------------------* 
                         If read_name_e <> "" Then
-                            dummy1 = tab_Main.Controls.Item(read_tp).Controls.Item(read_name_e)
+                            parent_control = tab_Main.Controls.Item(read_tp).Controls.Item(read_name_e)
                         End If
 
                         '*------------------------------------------------------------------------------*
                         '* Writing element of the TabPage (c)                                           *
                         '*------------------------------------------------------------------------------* 
-                        If dummy1.Controls.ContainsKey(read_pos_c) Then
+                        If parent_control.Controls.ContainsKey(read_pos_c) Then
                             If k = 1 Then
                                 If read_tp = "pg_CylinderSettings" Then
                                     S = S + "§" + read_value_j
@@ -300,10 +300,10 @@ Partial Public Class frm_WelletraTool
                                 '*------------------------------------------------------------------------------*
                                 '* Writing element of the TabPage (j)                                           *
                                 '*------------------------------------------------------------------------------* 
-                                If TypeOf dummy1.Controls.Item(read_pos_c) Is CheckBox Then
-                                    CType(dummy1.Controls.Item(read_pos_c), CheckBox).Checked = CInt(read_value_j)
+                                If TypeOf parent_control.Controls.Item(read_pos_c) Is CheckBox Then
+                                    CType(parent_control.Controls.Item(read_pos_c), CheckBox).Checked = CInt(read_value_j)
                                 Else
-                                    dummy1.Controls.Item(read_pos_c).Text = read_value_j
+                                    parent_control.Controls.Item(read_pos_c).Text = read_value_j
                                 End If
 
                             End If
