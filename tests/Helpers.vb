@@ -43,15 +43,30 @@ Public Class Drive
         End SyncLock
     End Function
 
-    ''' <summary>The values written to parameter.subindex, in order.</summary>
+    ''' <summary>The values written to parameter.subindex, in order, once all the stand-in printed has come in.</summary>
     Public Function Writes(ByVal Key As String) As String()
+        Settle()
         Return Lines().Where(Function(l) l.StartsWith("write " & Key & " = ")).Select(Function(l) l.Split(" "c)(3)).ToArray()
     End Function
 
+    ''' <summary>Forgets what the stand-in printed so far, once all of it has come in.</summary>
     Public Sub Clear()
+        Settle()
         SyncLock Output
             Output.Clear()
         End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Waits until no more lines come in: they arrive on another thread, and while this thread
+    ''' sleeps without DoEvents no timer of the window sends a telegram.
+    ''' </summary>
+    Private Sub Settle()
+        Dim Count As Integer = -1
+        Do Until Count = Lines().Length
+            Count = Lines().Length
+            Threading.Thread.Sleep(100)
+        Loop
     End Sub
 
     ''' <summary>Stops answering, as a converter that is switched off.</summary>
