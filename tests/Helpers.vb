@@ -62,11 +62,11 @@ Public Class Drive
     ''' sleeps without DoEvents no timer of the window sends a telegram.
     ''' </summary>
     Private Sub Settle()
-        Dim Count As Integer = -1
-        Do Until Count = Lines().Length
+        Dim Count As Integer
+        Do
             Count = Lines().Length
             Threading.Thread.Sleep(100)
-        Loop
+        Loop Until Count = Lines().Length
     End Sub
 
     ''' <summary>Stops answering, as a converter that is switched off.</summary>
